@@ -1,0 +1,51 @@
+Partial Class DiscountForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chk_dep6 As CheckBox
+    Friend WithEvents chk_dep5 As CheckBox
+    Friend WithEvents chk_dep4 As CheckBox
+    Friend WithEvents chk_dep3 As CheckBox
+    Friend WithEvents chk_dep2 As CheckBox
+    Friend WithEvents chk_dep1 As CheckBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents chk_dep12 As CheckBox
+    Friend WithEvents txt_dep12 As TextBox
+    Friend WithEvents cmb_dep12 As ComboBox
+    Friend WithEvents chk_dep11 As CheckBox
+    Friend WithEvents txt_dep11 As TextBox
+    Friend WithEvents cmb_dep11 As ComboBox
+    Friend WithEvents chk_dep10 As CheckBox
+    Friend WithEvents txt_dep10 As TextBox
+    Friend WithEvents cmb_dep10 As ComboBox
+    Friend WithEvents chk_dep9 As CheckBox
+    Friend WithEvents txt_dep9 As TextBox
+    Friend WithEvents cmb_dep9 As ComboBox
+    Friend WithEvents cmb_takist As ComboBox
+    Friend WithEvents Button27 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox10 As TextBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Button44 As Button
+    Friend WithEvents Button45 As Button
+    Friend WithEvents Button48 As Button
+    Friend WithEvents Button47 As Button
+    Friend WithEvents Button46 As Button
+    Friend WithEvents Button49 As Button
+    Friend WithEvents Button50 As Button
+    Friend WithEvents Button52 As Button
+End Class
