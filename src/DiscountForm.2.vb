@@ -157,7 +157,7 @@ Partial Public Class DiscountForm
             Baslik3TextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(2)
             Baslik4TextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(3)
             Baslik5TextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(4)
-            VdTextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(5)
+            ExtraInfoTextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(5)
             VnoTextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(6)
             MersisTextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(7)
             SicilnoTextBox.Text = CallByName(cevap, Constants.ResponseMethodName(), CallType.Get, New String() {Constants.LineBreak()}, StringSplitOptions.None)(8)

@@ -176,7 +176,7 @@ Partial Public Class DiscountForm
         TxtTutarOdeme.Text = 0
         tutar = 0
         Label13.Text = a.Constants.eh()
-        cevap = PosMain.ProcessCommand(a.Constants.rv() & TxtTcvdNo.Text & a.Constants.pa() & BarcodeTextBox.Text & a.Constants.pa() & TxtSira.Text & a.Constants.pa() & Now.Date.ToString(a.Constants.rw()) & a.Constants.pb())
+        cevap = PosMain.ProcessCommand(a.Constants.rv() & TxtTcvdNo.Text & a.Constants.pa() & TxtSeri.Text & a.Constants.pa() & TxtSira.Text & a.Constants.pa() & Now.Date.ToString(a.Constants.rw()) & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class DiscountForm
         PosMain.LogMessageToFile(a.Constants.ry() & FisLimitTextBox.Text)
         ' Header fields are joined with pa in a fixed order that the command expects. An empty
         ' text box still sends an empty field.
-        cevap = PosMain.ProcessCommand(a.Constants.rz() & Baslik1TextBox.Text & a.Constants.pa() & Baslik2TextBox.Text & a.Constants.pa() & Baslik3TextBox.Text & a.Constants.pa() & Baslik4TextBox.Text & a.Constants.pa() & Baslik5TextBox.Text & a.Constants.pa() & TaxOfficeTextBox.Text & a.Constants.pa() & VnoTextBox.Text & a.Constants.pa() & MersisTextBox.Text & a.Constants.pa() & SicilnoTextBox.Text & a.Constants.pa() & ExtraInfoTextBox.Text & a.Constants.pb())
+        cevap = PosMain.ProcessCommand(a.Constants.rz() & Baslik1TextBox.Text & a.Constants.pa() & Baslik2TextBox.Text & a.Constants.pa() & Baslik3TextBox.Text & a.Constants.pa() & Baslik4TextBox.Text & a.Constants.pa() & Baslik5TextBox.Text & a.Constants.pa() & ExtraInfoTextBox.Text & a.Constants.pa() & VnoTextBox.Text & a.Constants.pa() & MersisTextBox.Text & a.Constants.pa() & SicilnoTextBox.Text & a.Constants.pa() & WebTextBox.Text & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class DiscountForm
             PosMain.deps(6).limit = 9999999
             PosMain.deps(7).kdvid = Dep8ComboBox.SelectedIndex
             PosMain.deps(7).isim = Dep8TextBox.Text
-            PosMain.deps(7).yemek = DependencyCheck8.Checked.ToString()
+            PosMain.deps(7).yemek = Dep8CheckBox.Checked.ToString()
             PosMain.deps(7).limit = 9999999
             PosMain.deps(8).kdvid = OptionCombo9.SelectedIndex
             PosMain.deps(8).isim = InputBox9.Text

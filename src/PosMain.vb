@@ -15,7 +15,7 @@ Public Module PosMain
     Public ZReportNo As Integer = 0
     Public indirim As DiscountInfo
     Public timer As Timers.Timer
-    Public deps() As TaxItem
+    Public deps(11) As TaxItem
     Public kurs() As CurrencyInfo
     Public yoneticisifre As String = Constants.et()
     Public okcbaglanti_tip As String
@@ -64,12 +64,12 @@ Public Module PosMain
         Application.EnableVisualStyles()
         Try
             If args(0) = Constants.tq() Then
-                Application.Run(Forms2.ServiceForm())
+                Application.Run(My.Forms.DiscountForm)
             ElseIf args(0) = Constants.fq() Then
-                Application.Run(Forms2.ListenerForm())
+                Application.Run(My.Forms.PaymentForm)
             End If
         Catch ex As Exception
-            Application.Run(Forms2.MainForm)
+            Application.Run(My.Forms.DiscountForm)
         End Try
 
     End Sub
@@ -77,8 +77,8 @@ Public Module PosMain
 
     Public Sub LogMessage(ByVal message As String)
 
-        Forms2.MainForm().AcikkalancbDebug.Items.Add(message)
-        Forms2.ListenerForm.LcbDebug.Items.Add(message)
+        My.Forms.DiscountForm.ItemList.Items.Add(message)
+        My.Forms.PaymentForm.ItemsListBox.Items.Add(message)
 
         Dim writer As New StreamWriter(Constants.tr() & Now().ToString(Constants.ts(), CultureInfo.InvariantCulture) & Constants.tt(), True)
 
@@ -95,13 +95,13 @@ Public Module PosMain
     End Sub
 
     Public Sub LogMessageToFile(ByVal message As String)
-        If Not FileSystemHost.FileSystem.DirectoryExists(Application.StartupPath & Constants.tw()) Then
+        If Not My.Computer.FileSystem.DirectoryExists(Application.StartupPath & Constants.tw()) Then
 
             MkDir(Application.StartupPath & Constants.tw)
         End If
 
-        Forms2.MainForm().AcikkalancbDebug.Items.Add(message)
-        Forms2.ListenerForm.LcbDebug.Items.Add(message)
+        My.Forms.DiscountForm.ItemList.Items.Add(message)
+        My.Forms.PaymentForm.ItemsListBox.Items.Add(message)
 
 
         Dim writer As New StreamWriter(Constants.tx() & Now().ToString(Constants.ts(), CultureInfo.InvariantCulture) & Constants.tt(), True)
@@ -392,11 +392,11 @@ OSCILL:
                 Case Constants.uu()
                     result = Device.FormatLine(parameters(0), Constants.sa, Replace(parameters(2), Constants.pv, Constants.pa), parameters(3), Replace(parameters(4), Constants.pv, Constants.pa), parameters(5), parameters(6))
                 Case Constants.uv()
-                    result = Device.FormatOrder()
+                    result = Device.FormatSlip()
                 Case Constants.uw()
                     result = Device.FormatReturn()
                 Case Constants.ux()
-                    result = Device.FormatNote()
+                    result = Device.FormatVoid()
                 Case Constants.uy()
                     result = Device.FormatCancel()
                 Case Constants.uz()
@@ -426,7 +426,7 @@ OSCILL:
                 Case Constants.vl()
                     result = Device.FormatTax(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
                 Case Constants.vm()
-                    result = Device.FormatNote(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
+                    result = Device.FormatVoid(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
                 Case Constants.vn()
                     result = Device.FormatAmount(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
                 Case Constants.vo()
@@ -436,7 +436,7 @@ OSCILL:
                 Case Constants.vq()
                     result = Device.FormatCard(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
                 Case Constants.vr()
-                    result = Device.FormatOrder(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
+                    result = Device.FormatSlip(Replace(parameters(0), Constants.pv, Constants.pa), parameters(1), parameters(2), parameters(3), parameters(4))
                 Case Constants.vs()
                     result = Device.FormatCash()
                 Case Constants.vt()
@@ -460,15 +460,15 @@ OSCILL:
                 Case Constants.wc()
                     result = Device.FormatPayment(parameters(0), parameters(1), parameters(2))
                 Case Constants.wd()
-                    result = Device.FormatNote(parameters(0))
+                    result = Device.FormatVoid(parameters(0))
                 Case Constants.we()
                     result = Device.FormatLine(parameters(0), parameters(1), parameters(2), parameters(3), parameters(4), parameters(5), parameters(6), parameters(7), parameters(8), parameters(9))
                 Case Constants.wf()
                     result = Device.FormatReport()
                 Case Constants.wg()
-                    result = Device.FormatStatus()
+                    result = Device.FormatGiftCard()
                 Case Constants.wh()
-                    result = Device.FormatInfo()
+                    result = Device.FormatVat()
                 Case Constants.wi()
                     result = Device.FormatReceiptNumber()
                 Case Constants.wj()

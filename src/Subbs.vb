@@ -29,3 +29,15 @@ Friend Structure PaymentRecord
     Public PaidTotal As Decimal
     Public SequenceNo As Integer
 End Structure
+Friend Class ReceiptData
+    Public FiscalItems As New List(Of SaleItem)
+End Class
+Friend Structure SaleItem
+    Public DeptId As Integer
+    Public Barcode As String
+    Public Name As String
+    Public Quantity As Decimal
+    Public Price As Decimal
+    Public Status As Integer
+    Public Adj As Adjustment?
+End Structure
