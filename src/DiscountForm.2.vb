@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class DiscountForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub ResetDisplay(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetDisplay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Assigning 0 to Text converts it to "0" under Option Strict Off. The amount box is
         ' cleared before the command is sent, whatever the reply.
         TxtTutarOdeme.Text = 0
@@ -16,7 +16,7 @@ Partial Public Class DiscountForm
 
     End Sub
 
-    Private Sub SubmitEntry(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitEntry(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         cevap = PosMain.ProcessCommand(Constants.EntryCommand() & TxtTutarOdeme.Text & Constants.Separator() & anlikdoviz & Constants.Separator() & NoteBox10.Text & Constants.Separator() & NoteBox11.Text & Constants.Separator() & NoteBox12.Text & Constants.Terminator())
         If cevap <> Constants.ErrorResult() Then
             PosMain.LogMessageToFile(cevap)
@@ -25,7 +25,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub RequestStatus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RequestStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         cevap = PosMain.ProcessCommand(Constants.StatusCommand())
         If cevap <> Constants.ErrorResult() Then
             PosMain.LogMessageToFile(cevap)
@@ -34,7 +34,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SubmitDatedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitDatedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         TxtTutarOdeme.Text = 0
         ' Now.Date has no time part, so only today's date, formatted with DateFormat, goes to the
         ' device.
@@ -46,7 +46,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SubmitDatedReport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitDatedReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         TxtTutarOdeme.Text = 0
         cevap = PosMain.ProcessCommand(Constants.DatedReportCommand() & Now.Date.ToString(Constants.DateFormat()) & Constants.Separator() & anlikdoviz & Constants.Terminator())
         If cevap <> Constants.ErrorResult() Then
@@ -56,7 +56,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SubmitDatedSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitDatedSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         TxtTutarOdeme.Text = 0
         cevap = PosMain.ProcessCommand(Constants.DatedSummaryCommand() & Now.Date.ToString(Constants.DateFormat()) & Constants.Separator() & anlikdoviz & Constants.Terminator())
         If cevap <> Constants.ErrorResult() Then
@@ -66,7 +66,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub RecalculateTotal(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RecalculateTotal(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         cevap = PosMain.ProcessCommand(Constants.TotalCommand())
         If cevap <> Constants.ErrorResult() Then
             PosMain.LogMessageToFile(Constants.TotalPrefix() & cevap)
@@ -76,7 +76,7 @@ Partial Public Class DiscountForm
         TxtTutarOdeme.Text = cevap
     End Sub
 
-    Private Sub SubmitSaleWithErrorHandling(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitSaleWithErrorHandling(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' SaleSeparator, not Separator, sits between the amount and the currency field.
         cevap = PosMain.ProcessCommand(Constants.SaleCommand() & TxtTutarOdeme.Text & Constants.SaleSeparator() & anlikdoviz & Constants.Separator() & NoteBox10.Text & Constants.Separator() & NoteBox11.Text & Constants.Separator() & NoteBox12.Text & Constants.Terminator())
         ' ProcessCommand runs before this Try, so exceptions it raises are not caught here. Only
@@ -92,7 +92,7 @@ Partial Public Class DiscountForm
         End Try
     End Sub
 
-    Private Sub SubmitSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         ' SelectedValue is an Object. If nothing is selected, & joins it as an empty string and
         ' the field is sent empty.
         cevap = PosMain.ProcessCommand(Constants.SelectedRecordCommand() & TxtTutarOdeme.Text & Constants.Separator() & PaymentMethodComboBox.SelectedValue & Constants.Separator() & anlikdoviz & Constants.Separator() & NoteBox10.Text & Constants.Separator() & NoteBox11.Text & Constants.Separator() & NoteBox12.Text & Constants.Terminator())
@@ -108,7 +108,7 @@ Partial Public Class DiscountForm
         End Try
     End Sub
 
-    Private Sub SubmitDiscountRate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitDiscountRate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' FormatNumber rounds to two decimals in the current culture, with digit grouping by
         ' default. For example, 7 becomes a string such as 7.00. Every Separator in that text is
         ' then replaced, so the amount stays a single field. Text that is not numeric makes
@@ -124,7 +124,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SubmitDiscountAmount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitDiscountAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         cevap = PosMain.ProcessCommand(Constants.DiscountAmountCommand() & Replace(FormatNumber(TxtTutarDepartman.Text, 2), Constants.Separator(), Constants.DecimalReplacement(), 1, , CompareMethod.Binary) & Constants.DiscountSeparator() & PosMain.indirim.tip & Constants.Separator() & PosMain.indirim.tutar & Constants.Separator() & anlikdoviz & Constants.Terminator())
         If cevap <> Constants.ErrorResult() Then
             PosMain.LogMessageToFile(cevap)
@@ -134,7 +134,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub LoadOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
         PosMain.LogMessageToFile(Constants.OrderDetailsStartMessage())
         ' The password is stored on PosMain before sending, so other code reading yoneticisifre
         ' sees this value even if the command fails.
@@ -165,7 +165,7 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SendDiscountRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendDiscountRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         cevap = PosMain.ProcessCommand(Constants.DiscountRecordCommand() & Replace(FormatNumber(TxtTutarDepartman.Text, 2), Constants.Separator(), Constants.DecimalReplacement(), 1, , CompareMethod.Binary) & Constants.DiscountRecordSeparator() & PosMain.indirim.tip & Constants.Separator() & PosMain.indirim.tutar & Constants.Separator() & anlikdoviz & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
         ' The reply is not checked here, so the error result is logged as is, and the discount
@@ -173,29 +173,29 @@ Partial Public Class DiscountForm
         PosMain.indirim.tutar = 0
     End Sub
 
-    Private Sub SendDiscountNote(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendDiscountNote(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         cevap = PosMain.ProcessCommand(Constants.DiscountNoteCommand() & Replace(FormatNumber(TxtTutarDepartman.Text, 2), Constants.Separator(), Constants.DecimalReplacement(), 1, , CompareMethod.Binary) & Constants.DiscountSeparator() & PosMain.indirim.tip & Constants.Separator() & PosMain.indirim.tutar & Constants.Separator() & anlikdoviz & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
         PosMain.indirim.tutar = 0
     End Sub
 
-    Private Sub SendDiscountInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendDiscountInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         cevap = PosMain.ProcessCommand(Constants.DiscountInvoiceCommand() & Replace(FormatNumber(TxtTutarDepartman.Text, 2), Constants.Separator(), Constants.DecimalReplacement(), 1, , CompareMethod.Binary) & Constants.DiscountSeparator() & PosMain.indirim.tip & Constants.Separator() & PosMain.indirim.tutar & Constants.Separator() & anlikdoviz & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
         PosMain.indirim.tutar = 0
     End Sub
 
-    Private Sub SubmitPairRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitPairRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cevap = PosMain.ProcessCommand(Constants.PairRecordCommand() & CmbKasiyerKod.Text & Constants.Separator() & TxtKasiyerSifre.Text & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub RequestSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RequestSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         cevap = PosMain.ProcessCommand(Constants.SummaryCommand())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub ValidateAndPay(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateAndPay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
         ' Val returns 0 for empty text or text without a leading number, so those inputs are
         ' blocked too. Val always reads a period as the decimal point.
         If Val(TxtTutarOdeme.Text) = 0 Then
@@ -208,28 +208,28 @@ Partial Public Class DiscountForm
         End If
     End Sub
 
-    Private Sub SendItemQuery(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendItemQuery(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         ' This uses ItemQueryTerminator, not Terminator, to end the command.
         cevap = PosMain.ProcessCommand(Constants.ItemQueryCommand() & TxtTutarIndirim.Text & Constants.ItemQueryTerminator())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub SendItemCorrection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendItemCorrection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         cevap = PosMain.ProcessCommand(Constants.ItemCorrectionCommand() & TxtTutarIndirim.Text & Constants.ItemQueryTerminator())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub SendCustomerQuery(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendCustomerQuery(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         cevap = PosMain.ProcessCommand(Constants.CustomerQueryCommand() & DiscountAmountBox.Text & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub SendCustomerDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendCustomerDetail(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         cevap = PosMain.ProcessCommand(Constants.CustomerDetailCommand() & DiscountAmountBox.Text & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub ShowInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton51.Click
         ' The reply is logged as is, with no check against the error result.
         PosMain.LogMessageToFile(PosMain.ProcessCommand(Constants.InfoCommand()))
     End Sub

@@ -46,7 +46,7 @@ Partial Public Class DiscountForm
 
     End Sub
 
-    Private Sub OnCalculateClick(sender As Object, e As EventArgs)
+    Private Sub OnCalculateClick(sender As Object, e As EventArgs) Handles RefreshButton.Click
         ' The field order of this command is fixed. Amount, currency, then the three note boxes,
         ' each separated by pa and closed by pb.
         cevap = PosMain.ProcessCommand(a.Constants.rb() & TxtTutarOdeme.Text & a.Constants.pa() & anlikdoviz & a.Constants.pa() & NoteBox10.Text & a.Constants.pa() & NoteBox11.Text & a.Constants.pa() & NoteBox12.Text & a.Constants.pb())
@@ -57,47 +57,47 @@ Partial Public Class DiscountForm
         End Try
     End Sub
 
-    Private Sub btnKasaLogon_Click(sender As Object, e As EventArgs)
+    Private Sub btnKasaLogon_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.rc())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnShowInfoClick(sender As Object, e As EventArgs)
+    Private Sub OnShowInfoClick(sender As Object, e As EventArgs) Handles DeleteButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.rd())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub btnIskontoyu_Click(sender As Object, e As EventArgs)
+    Private Sub btnIskontoyu_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.re() & BankComboBox.SelectedValue & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnCalculateTotalClick(sender As Object, e As EventArgs)
+    Private Sub OnCalculateTotalClick(sender As Object, e As EventArgs) Handles ActionButton46.Click
         cevap = PosMain.ProcessCommand(a.Constants.rf() & StartDatePicker.Value & a.Constants.pa() & EndDatePicker.Value & a.Constants.pa() & CodeTextBox.Text & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnCalculateCostClick(sender As Object, e As EventArgs)
+    Private Sub OnCalculateCostClick(sender As Object, e As EventArgs) Handles ActionButton47.Click
         cevap = PosMain.ProcessCommand(a.Constants.rg() & TextBox2.Text & a.Constants.pa() & TextBox1.Text & a.Constants.po() & CodeTextBox.Text & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnShowReceiptClick(sender As Object, e As EventArgs)
+    Private Sub OnShowReceiptClick(sender As Object, e As EventArgs) Handles ActionButton48.Click
         cevap = PosMain.ProcessCommand(a.Constants.rh() & StartDatePicker.Value & a.Constants.pa() & EndDatePicker.Value & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnSendOrderClick(sender As Object, e As EventArgs)
+    Private Sub OnSendOrderClick(sender As Object, e As EventArgs) Handles ActionButton50.Click
         cevap = PosMain.ProcessCommand(a.Constants.ri() & TextBox2.Text & a.Constants.pa() & TextBox1.Text & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnClearCartClick(sender As Object, e As EventArgs)
+    Private Sub OnClearCartClick(sender As Object, e As EventArgs) Handles ApplyButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.rj())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnLogoutClick(sender As Object, e As EventArgs)
+    Private Sub OnLogoutClick(sender As Object, e As EventArgs) Handles ExitButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.rk())
         PosMain.LogMessageToFile(cevap)
     End Sub
@@ -141,12 +141,12 @@ Partial Public Class DiscountForm
 
     End Sub
 
-    Private Sub OnOpenSettingsClick(sender As Object, e As EventArgs)
+    Private Sub OnOpenSettingsClick(sender As Object, e As EventArgs) Handles BackButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.ro())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnResetClick(sender As Object, e As EventArgs)
+    Private Sub OnResetClick(sender As Object, e As EventArgs) Handles HelpButton.Click
         ' The amount is cleared on screen and in tutar before the command goes out.
         TxtTutarOdeme.Text = 0
         tutar = 0
@@ -154,25 +154,25 @@ Partial Public Class DiscountForm
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnEnterAmountClick(sender As Object, e As EventArgs)
+    Private Sub OnEnterAmountClick(sender As Object, e As EventArgs) Handles Button36.Click
         ' InputBox returns an empty string on Cancel, and the command is still sent with it.
         cevap = PosMain.ProcessCommand(a.Constants.rq() & InputBox(a.Constants.rr(), a.Constants.rs(), 0) & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnShowHelpClick(sender As Object, e As EventArgs)
+    Private Sub OnShowHelpClick(sender As Object, e As EventArgs) Handles NextButton.Click
         cevap = PosMain.ProcessCommand(a.Constants.rt())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnPrintSaleClick(sender As Object, e As EventArgs)
+    Private Sub OnPrintSaleClick(sender As Object, e As EventArgs) Handles Button51.Click
         Label13.Text = a.Constants.eh()
         ' The date is today's date formatted with pf, not a value taken from the form.
         cevap = PosMain.ProcessCommand(a.Constants.ru() & TxtTcvdNo.Text & a.Constants.pa() & TxtSira.Text & a.Constants.pa() & Now.Date.ToString(a.Constants.pf()) & a.Constants.pa() & TxtTutarOdeme.Text & a.Constants.pa() & TxtMusteriPlaka.Text & a.Constants.pa() & TxtTutarDepartman.Text & a.Constants.pb())
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnPrintReportClick(sender As Object, e As EventArgs)
+    Private Sub OnPrintReportClick(sender As Object, e As EventArgs) Handles ActionButton52.Click
         TxtTutarOdeme.Text = 0
         tutar = 0
         Label13.Text = a.Constants.eh()
@@ -180,12 +180,12 @@ Partial Public Class DiscountForm
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnCartCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OnCartCheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         ' The cart-sale flag follows the checkbox immediately. No command is sent here.
         PosMain.sepetsatis = CheckBox1.Checked
     End Sub
 
-    Private Sub OnSubmitRequestClick(sender As Object, e As EventArgs)
+    Private Sub OnSubmitRequestClick(sender As Object, e As EventArgs) Handles Button38.Click
         ' The log records the entered limit rather than the reply, because cevap is overwritten by
         ' the header command right after.
         cevap = PosMain.ProcessCommand(a.Constants.rx() & FisLimitTextBox.Text & a.Constants.pb())
@@ -196,7 +196,7 @@ Partial Public Class DiscountForm
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnSaveSettingsClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveSettingsClick(sender As Object, e As EventArgs) Handles DepkaydetButton.Click
         Try
 
             ' SelectedIndex is -1 when no tax option is selected, and that value is stored as is.
