@@ -157,7 +157,7 @@ Public Module PosMain
 
     Public Function Utf8BytesToString(ByVal data() As Byte, ByVal offset As Integer, ByVal count As Integer) As String
 
-        Return System.Text.Encoding.UTF8.GetString(data, offset, data.Length)
+        Return System.Text.Encoding.UTF8.GetString(data, offset, count)
     End Function
 
     Public Function FormatBytes(ByVal data() As Byte) As String
@@ -207,7 +207,7 @@ Public Module PosMain
         Dim crcBytes() As Byte = BitConverter.GetBytes(crc)
         Array.Reverse(crcBytes)
 
-        Return &H0
+        Return BitConverter.ToUInt16(crcBytes, 0)
     End Function
 
     Public Function ComputeChecksum8(ByVal data() As Byte, ByVal length As Integer, ByVal start As Byte) As Byte

@@ -1,3 +1,8 @@
+' Stand-in for the fiscal printer's SDK, which no registry serves: a plain in-memory printer with
+' only the members FiscalPrinterBridge calls. Replies are fields joined by Constants.qh(), the
+' status in field 0; a refusal has status 1 and leaves its reason for GetLastLog. What a real
+' printer would print is appended as text lines to <LogDirectory>/<FiscalRegisterNo>.txt.
+
 Imports System.IO
 Imports System.IO.Ports
 Imports System.Net
@@ -6,11 +11,6 @@ Imports System.Runtime.CompilerServices
 Imports CurrencyConverter
 Imports Hugin.Common
 Imports Newtonsoft.Json
-
-' Stand-in for the fiscal printer's SDK, which no registry serves: a plain in-memory printer with
-' only the members FiscalPrinterBridge calls. Replies are fields joined by Constants.qh(), the
-' status in field 0; a refusal has status 1 and leaves its reason for GetLastLog. What a real
-' printer would print is appended as text lines to <LogDirectory>/<FiscalRegisterNo>.txt.
 
 Namespace Global.Hugin.Common
     Public Class DeviceInfo
@@ -136,7 +136,7 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         End Function
 
         Public Function PrintReturnDocumentHeader(issued As Date, serial As String, documentNo As String, customer As Customer) As String
-            Return Open("RETURN", issued.ToShortDateString(), serial, documentNo, customer.TCKN_VKN, customer.Name)
+            Return Open("RETURN", issued.ToShortDateString(), serial, documentNo, customer?.TCKN_VKN, customer?.Name)
         End Function
 
         Public Function PrintParkDocument(plate As String, entered As Date) As String
@@ -161,7 +161,7 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         Public Function PrintJSONDocumentDeptOnly(json As String) As String
             If Not Linked() Then Return Refuse(NotLinked)
             Dim receipt As ReceiptData = JsonConvert.DeserializeObject(Of ReceiptData)(json)
-            If receipt Is Nothing OrElse receipt.FiscalItems.Count = 0 Then Return Refuse("the document has no items")
+            If receipt?.FiscalItems Is Nothing OrElse receipt.FiscalItems.Count = 0 Then Return Refuse("the document has no items")
             Return Sell(receipt.FiscalItems)
         End Function
 

@@ -50,7 +50,8 @@ Friend Class Register
 
     ''' <summary>What the stand-in printer has printed for this register.</summary>
     Function Printed() As String
-        Return File.ReadAllText(Path.Combine(Application.StartupPath & Constants.tw(), Terminal & ".txt"))
+        Dim file As String = Path.Combine(Application.StartupPath & Constants.tw(), Terminal & ".txt")
+        Return If(IO.File.Exists(file), IO.File.ReadAllText(file), "")
     End Function
 
     Sub Dispose() Implements IDisposable.Dispose
