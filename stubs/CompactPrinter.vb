@@ -101,15 +101,11 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         End Function
 
         Public Function CashIn(amount As Decimal) As String
-            If Not Linked() Then Return Refuse(NotLinked)
-            Print("CASH IN " & amount)
-            Return Reply(Constants.cm())
+            Return PrintLine("CASH IN " & amount)
         End Function
 
         Public Function CashOut(amount As Decimal) As String
-            If Not Linked() Then Return Refuse(NotLinked)
-            Print("CASH OUT " & amount)
-            Return Reply(Constants.cm())
+            Return PrintLine("CASH OUT " & amount)
         End Function
 
 #Region "Documents"
@@ -126,9 +122,7 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         End Function
 
         Public Function PrintFoodDocumentHeader() As String
-            If Not Linked() Then Return Refuse(NotLinked)
-            Print("FOOD DOCUMENT")
-            Return Reply(Constants.cm())
+            Return PrintLine("FOOD DOCUMENT")
         End Function
 
         Public Function PrintCollectionDocumentHeader(serial As String, issued As Date, amount As Decimal, subscriberNo As String, documentNo As String, fee As Decimal) As String
@@ -140,9 +134,7 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         End Function
 
         Public Function PrintParkDocument(plate As String, entered As Date) As String
-            If Not Linked() Then Return Refuse(NotLinked)
-            Print("PARK DOCUMENT " & plate & " " & entered)
-            Return Reply(Constants.cm())
+            Return PrintLine("PARK DOCUMENT " & plate & " " & entered)
         End Function
 
         Private Function Open(title As String, ParamArray details() As String) As String
@@ -272,34 +264,29 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         End Function
 
         Public Function PrintEndDayReport() As String
-            Return Report("END OF DAY REPORT")
+            Return PrintLine("END OF DAY REPORT")
         End Function
 
         Public Function PrintEJDetail(copies As Integer) As String
-            Return Report("EJ DETAIL REPORT")
+            Return PrintLine("EJ DETAIL REPORT")
         End Function
 
         Public Function PrintEJPeriodic(firstZ As Integer, firstDocument As Integer, lastZ As Integer, lastDocument As Integer, copies As Integer) As String
-            Return Report("EJ PERIODIC REPORT Z" & firstZ & "/" & firstDocument & " - Z" & lastZ & "/" & lastDocument)
+            Return PrintLine("EJ PERIODIC REPORT Z" & firstZ & "/" & firstDocument & " - Z" & lastZ & "/" & lastDocument)
         End Function
 
         Public Function PrintEJPeriodic(firstDate As Date, lastDate As Date, copies As Integer) As String
-            Return Report("EJ PERIODIC REPORT " & firstDate & " - " & lastDate)
+            Return PrintLine("EJ PERIODIC REPORT " & firstDate & " - " & lastDate)
         End Function
 
         Public Function PrintPeriodicDateReport(firstDate As Date, lastDate As Date, copies As Integer, detailed As Boolean) As String
-            Return Report("PERIODIC DATE REPORT " & firstDate & " - " & lastDate)
+            Return PrintLine("PERIODIC DATE REPORT " & firstDate & " - " & lastDate)
         End Function
 
         Public Function PrintPeriodicZZReport(firstZ As Integer, lastZ As Integer, copies As Integer, detailed As Boolean) As String
-            Return Report("PERIODIC Z REPORT " & firstZ & " - " & lastZ)
+            Return PrintLine("PERIODIC Z REPORT " & firstZ & " - " & lastZ)
         End Function
 
-        Private Function Report(title As String, <CallerMemberName> Optional caller As String = Nothing) As String
-            If Not Linked() Then Return Refuse(NotLinked, caller)
-            Print(title)
-            Return Reply(Constants.cm())
-        End Function
 #End Region
 
 #Region "Tables"
@@ -380,6 +367,13 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
         Private Const NotLinked As String = "not connected"
         Private Const NoDocument As String = "no document is open"
         Private Const NoSlot As String = "no such table slot"
+
+        ' Prints one line once connected.
+        Private Function PrintLine(text As String, <CallerMemberName> Optional caller As String = Nothing) As String
+            If Not Linked() Then Return Refuse(NotLinked, caller)
+            Print(text)
+            Return Reply(Constants.cm())
+        End Function
 
         Private Function Refuse(reason As String, <CallerMemberName> Optional caller As String = Nothing) As String
             lastCall = caller
