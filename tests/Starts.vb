@@ -1,14 +1,13 @@
 Public Class Starts
     <Fact>
     Public Sub EachStartOpensItsScreen()
-        Dim tabs As Integer = 0
-        Start({}, Sub(window) tabs = DirectCast(window, DiscountForm).TabControl1.TabCount)
-        Assert.Equal(6, tabs)
-        tabs = 0
-        Start({Constants.tq()}, Sub(window) tabs = DirectCast(window, DiscountForm).TabControl1.TabCount)
-        Assert.Equal(6, tabs)
-        Dim list As ListBox = Nothing
-        Start({Constants.fq()}, Sub(window) list = DirectCast(window, PaymentForm).ItemsListBox)
-        Assert.NotNull(list)
+        For Each args In {New String() {}, New String() {Constants.tq()}}
+            Dim tabs As Integer = 0
+            Start(args, Sub(window) tabs = DirectCast(window, DiscountForm).TabControl1.TabCount)
+            Assert.Equal(6, tabs)
+        Next
+        Dim controls As Integer = 0
+        Start({Constants.fq()}, Sub(window) controls = DirectCast(window, PaymentForm).Controls.Count)
+        Assert.Equal(48, controls)
     End Sub
 End Class
