@@ -1,7 +1,8 @@
 ' Stand-in for the fiscal printer's SDK, which no registry serves: a plain in-memory printer with
 ' only the members FiscalPrinterBridge calls. Replies are fields joined by Constants.qh(), the
-' status in field 0; a refusal has status 1 and leaves its reason for GetLastLog. What a real
-' printer would print is appended as text lines to <LogDirectory>/<FiscalRegisterNo>.txt.
+' status in field 0; a refusal has status 1 and leaves its reason for GetLastLog, a call carried
+' out leaves none. What a real printer would print is appended as text lines to
+' <LogDirectory>/<FiscalRegisterNo>.txt.
 
 Imports System.IO
 Imports System.IO.Ports
@@ -73,7 +74,9 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
             Return CStr(True)
         End Function
 
+        ' Every call but GetLastLog and ClearError begins here, so the last log tells of this call alone.
         Private Function Linked() As Boolean
+            ClearError()
             Return (link IsNot Nothing AndAlso link.Connected) OrElse (port IsNot Nothing AndAlso port.IsOpen)
         End Function
 

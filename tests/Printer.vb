@@ -105,7 +105,7 @@ Public Class Printer
         Using register As New Register
             Send(Constants.ut(), "Tea", "", "1", "1", "100", "0", "", "", "")
             Assert.Equal("the document is not paid in full", Send(Constants.uw()))
-            Send(Constants.vg(), "60", Constants.bo(), "", "", "")
+            Assert.Equal("", Send(Constants.vg(), "60", Constants.bo(), "", "", ""))
             Assert.Equal("60", Send(Constants.ug()))
             Assert.Equal(Ok, Send(Constants.vf(), "1"))
             Assert.Equal("0", Send(Constants.ug()))

@@ -29,6 +29,30 @@ Friend Module Support
         PosMain.Main(args)
         failure?.Throw()
     End Sub
+
+    ''' <summary>
+    ''' Clicks each button, on its tab when it has one, closing any modal prompt it opens; returns the
+    ''' texts of the buttons that added no line to list.
+    ''' </summary>
+    Function SilentButtons(list As ListBox, buttons() As Button) As List(Of String)
+        Dim silent As New List(Of String)
+        AddHandler Application.Idle, AddressOf CloseDialogs
+        For Each button In buttons
+            Dim tab = TryCast(button.Parent, TabPage)
+            If tab IsNot Nothing Then DirectCast(tab.Parent, TabControl).SelectedTab = tab
+            Dim lines As Integer = list.Items.Count
+            button.PerformClick()
+            If list.Items.Count = lines Then silent.Add(button.Text)
+        Next
+        RemoveHandler Application.Idle, AddressOf CloseDialogs
+        Return silent
+    End Function
+
+    Private Sub CloseDialogs(sender As Object, e As EventArgs)
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(form) form.Modal).ToArray()
+            dialog.Close()
+        Next
+    End Sub
 End Module
 
 ''' <summary>
