@@ -118,10 +118,10 @@ Partial Public Class DiscountForm
             PosMain.LogMessageToFile(cevap)
         Else
             PosMain.LogMessageToFile(Constants.DiscountRateFailedMessage() & FormatNumber(TxtTutarDepartman.Text, 2))
-            ' The discount amount is cleared only on failure, so a rejected discount is not sent
-            ' again with the next command.
-            PosMain.indirim.tutar = 0
         End If
+        ' The discount amount is cleared whatever the reply, so the same discount is not sent again
+        ' with the next command.
+        PosMain.indirim.tutar = 0
     End Sub
 
     Private Sub SubmitDiscountAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
@@ -130,8 +130,8 @@ Partial Public Class DiscountForm
             PosMain.LogMessageToFile(cevap)
         Else
             PosMain.LogMessageToFile(Constants.DiscountAmountFailedMessage() & FormatNumber(TxtTutarDepartman.Text, 2))
-            PosMain.indirim.tutar = 0
         End If
+        PosMain.indirim.tutar = 0
     End Sub
 
     Private Sub LoadOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click

@@ -6,6 +6,7 @@ Partial Public Class DiscountForm
         Dim ComboSource As New Dictionary(Of String, String)()
         ComboSource.Clear()
         ComboSource.Add(949, a.Constants.qw())
+        cmb.DataSource = Nothing
         cmb.Items.Clear()
         cmb.DataSource = New BindingSource(ComboSource, Nothing)
         cmb.DisplayMember = a.Constants.qx()
@@ -39,6 +40,7 @@ Partial Public Class DiscountForm
         End Try
         ' The combo is bound again after the loop so it shows whatever was gathered, even when the
         ' loop stopped early on an exception.
+        cmb.DataSource = Nothing
         cmb.Items.Clear()
         cmb.DataSource = New BindingSource(ComboSource, Nothing)
         cmb.DisplayMember = a.Constants.qx()
@@ -124,6 +126,7 @@ Partial Public Class DiscountForm
             Next
         Catch
         End Try
+        cmb.DataSource = Nothing
         cmb.Items.Clear()
         cmb.DataSource = New BindingSource(ComboSource, Nothing)
         cmb.DisplayMember = a.Constants.qx()
@@ -131,6 +134,7 @@ Partial Public Class DiscountForm
         ' cmb2 is optional. Passing Nothing binds only the first combo.
         If cmb2 Is Nothing Then Exit Sub
         Try
+            cmb2.DataSource = Nothing
             cmb2.Items.Clear()
             cmb2.DataSource = New BindingSource(ComboSource, Nothing)
             cmb2.DisplayMember = a.Constants.qx()
@@ -262,14 +266,10 @@ Partial Public Class DiscountForm
                 ' qz, and the device reads them in that order.
                 For u = 0 To PosMain.deps.Length - 1
 
-                    dephatasifirlama = dephatasifirlama & PosMain.deps(u).kdvid & a.Constants.qh() & PosMain.deps(u).kdvorani & a.Constants.qh() & PosMain.deps(u).isim & a.Constants.qh() & PosMain.deps(u).limit & a.Constants.qh() & PosMain.deps(u).yemek & a.Constants.qz()
+                    dephatasifirlama = dephatasifirlama & PosMain.deps(u).kdvid & a.Constants.qh() & PosMain.deps(u).kdvorani & a.Constants.qh() & PosMain.deps(u).isim & a.Constants.qh() & PosMain.deps(u).limit & a.Constants.qh() & Replace(Replace(PosMain.deps(u).yemek, a.Constants.sb(), 1), a.Constants.sc(), 0) & a.Constants.qz()
                 Next
             Catch t As Exception
             End Try
-
-            ' This replacement runs over the whole list, so department names containing either
-            ' text are changed too, not just the flag field.
-            dephatasifirlama = Replace(Replace(dephatasifirlama, a.Constants.sb(), 1), a.Constants.sc(), 0)
 
             Dim txmlkay As String = PosMain.ProcessCommand(a.Constants.sd() & dephatasifirlama & a.Constants.pa() & PosMain.yoneticisifre & a.Constants.pb())
         Catch ex As Exception

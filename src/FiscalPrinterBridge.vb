@@ -80,9 +80,9 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
             Try
                 Dim connRes As String = HuginOKC.Connect(Me.yazarkasaport, serverInfo)
 
-                ' The status field is tested as a Boolean using VB string-to-Boolean conversion. A
-                ' value that is neither numeric nor True/False throws and lands in the Catch.
-                If connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) Then
+                ' The status field is read as a number, and 0 means connected. A value that is not
+                ' numeric throws and lands in the Catch.
+                If connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = 0 Then
                     HuginOKC.LogDirectory = Application.StartupPath + Constants.tw
                     Return Constants.cm
                 Else
@@ -133,7 +133,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
             Try
                 Dim connRes As String = HuginOKC.Connect(client, serverInfo)
 
-                If connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) Then
+                If connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = 0 Then
                     HuginOKC.LogDirectory = Application.StartupPath + Constants.tw
                     Return Constants.cm
                 Else
@@ -346,7 +346,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
     Public Overrides Function FormatSlip() As String
 
         Dim json As String = JsonConvert.SerializeObject(sepet)
-        If json = Nothing Then
+        If sepet Is Nothing Then
             Return Constants.wz
         End If
         Dim start As String = HuginOKC.PrintJSONDocumentDeptOnly(json)
@@ -468,10 +468,11 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
     Public Overrides Function FormatLine(type As String, cusId As String, convRate As String, currency As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
 
         Dim retval As String = Constants.sa
-        ' A currency value of Constants.cm means the remaining subtotal (field 2 of PrintSubtotal)
-        ' is paid.
+        ' A currency value of Constants.cm means the remaining subtotal is paid: the total (field 2
+        ' of PrintSubtotal) less what is paid already (field 3).
         If currency = Constants.cm Then
-            currency = HuginOKC.PrintSubtotal(True).Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
+            Dim subtotal() As String = HuginOKC.PrintSubtotal(True).Split(New String() {Constants.qh}, StringSplitOptions.None)
+            currency = CDec(subtotal(2)) - CDec(subtotal(3))
         End If
         ' An empty conversion rate becomes 0. CInt later rounds it to a whole number, half to
         ' even.

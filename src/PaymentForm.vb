@@ -75,6 +75,7 @@ Public Class PaymentForm
     Private Sub DiscountAmountButton_Click(sender As Object, e As EventArgs) Handles DiscountAmountButton.Click
         cevap = PosMain.ProcessCommand(Constants.py() & Replace(FormatNumber(DepartmentAmountTextBox.Text, 2), Constants.pa(), Constants.pv()) & Constants.pw() & PosMain.indirim.tip & Constants.pa() & PosMain.indirim.tutar & Constants.pa() & anlikdoviz & Constants.pb())
         PosMain.LogMessageToFile(cevap)
+        PosMain.indirim.tutar = 0
     End Sub
     Private Sub SessionButton_Click(sender As Object, e As EventArgs) Handles SessionButton.Click
         PosMain.LogMessageToFile(Constants.qa())

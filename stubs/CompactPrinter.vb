@@ -68,10 +68,9 @@ Namespace Global.Hugin.POS.CompactPrinter.FP300
 
         Private Function Connected() As String
             If Not Linked() Then
-                Refuse("the port is not open")
-                Return CStr(False)
+                Return Refuse("the port is not open")
             End If
-            Return CStr(True)
+            Return Reply(0)
         End Function
 
         ' Every call but GetLastLog and ClearError begins here, so the last log tells of this call alone.

@@ -81,7 +81,7 @@ Public Class Printer
             Assert.Equal("0", Send(Constants.uh()))
             Assert.Equal(Ok, Send(Constants.uv()))
             Assert.Equal(70D, CDec(Send(Constants.uh())))
-            Assert.Equal("the document has no items", Send(Constants.uv()))
+            Assert.Equal(Constants.wz(), Send(Constants.uv()))
         End Using
     End Sub
 
@@ -116,10 +116,12 @@ Public Class Printer
             Assert.Contains("Ayse", register.Printed())
             Assert.Equal("no document is open", Send(Constants.uw()))
 
-            ' Constants.cm() as the amount pays the document's total.
+            ' Constants.cm() as the amount pays what is left of the document's total.
             Send(Constants.ut(), "Tea", "", "1", "1", "25", "0", "", "", "")
+            Send(Constants.vg(), "10", Constants.bo(), "", "", "")
             Assert.Equal(Ok, Send(Constants.vh(), Constants.cm(), "0", "0", "", "", "", ""))
             Assert.Equal("0", Send(Constants.ug()))
+            Assert.Contains("PAID 25" & Environment.NewLine, register.Printed())
 
             ' uy closes a document that is paid in full.
             Send(Constants.uk())
