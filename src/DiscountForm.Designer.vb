@@ -138,26 +138,26 @@ Partial Class DiscountForm
         Me.FisLimitTextBox = New System.Windows.Forms.TextBox()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.ActionButton49 = New System.Windows.Forms.Button()
-        Me.DependencyCheck12 = New System.Windows.Forms.CheckBox()
-        Me.InputBox12 = New System.Windows.Forms.TextBox()
-        Me.OptionCombo12 = New System.Windows.Forms.ComboBox()
-        Me.DependencyCheck11 = New System.Windows.Forms.CheckBox()
-        Me.InputBox11 = New System.Windows.Forms.TextBox()
-        Me.OptionCombo11 = New System.Windows.Forms.ComboBox()
-        Me.DependencyCheck10 = New System.Windows.Forms.CheckBox()
-        Me.InputBox10 = New System.Windows.Forms.TextBox()
-        Me.OptionCombo10 = New System.Windows.Forms.ComboBox()
-        Me.DependencyCheck9 = New System.Windows.Forms.CheckBox()
-        Me.InputBox9 = New System.Windows.Forms.TextBox()
-        Me.OptionCombo9 = New System.Windows.Forms.ComboBox()
+        Me.Dep12CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep12TextBox = New System.Windows.Forms.TextBox()
+        Me.Dep12ComboBox = New System.Windows.Forms.ComboBox()
+        Me.Dep11CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep11TextBox = New System.Windows.Forms.TextBox()
+        Me.Dep11ComboBox = New System.Windows.Forms.ComboBox()
+        Me.Dep10CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep10TextBox = New System.Windows.Forms.TextBox()
+        Me.Dep10ComboBox = New System.Windows.Forms.ComboBox()
+        Me.Dep9CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep9TextBox = New System.Windows.Forms.TextBox()
+        Me.Dep9ComboBox = New System.Windows.Forms.ComboBox()
         Me.Dep8CheckBox = New System.Windows.Forms.CheckBox()
         Me.Dep7CheckBox = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck6 = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck5 = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck4 = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck3 = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck2 = New System.Windows.Forms.CheckBox()
-        Me.DependencyCheck1 = New System.Windows.Forms.CheckBox()
+        Me.Dep6CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep5CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep4CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep3CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep2CheckBox = New System.Windows.Forms.CheckBox()
+        Me.Dep1CheckBox = New System.Windows.Forms.CheckBox()
         Me.CaptionLabel33 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
@@ -1830,26 +1830,26 @@ Partial Class DiscountForm
         '
         Me.TabPage4.BackColor = System.Drawing.SystemColors.Control
         Me.TabPage4.Controls.Add(Me.ActionButton49)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck12)
-        Me.TabPage4.Controls.Add(Me.InputBox12)
-        Me.TabPage4.Controls.Add(Me.OptionCombo12)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck11)
-        Me.TabPage4.Controls.Add(Me.InputBox11)
-        Me.TabPage4.Controls.Add(Me.OptionCombo11)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck10)
-        Me.TabPage4.Controls.Add(Me.InputBox10)
-        Me.TabPage4.Controls.Add(Me.OptionCombo10)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck9)
-        Me.TabPage4.Controls.Add(Me.InputBox9)
-        Me.TabPage4.Controls.Add(Me.OptionCombo9)
+        Me.TabPage4.Controls.Add(Me.Dep12CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep12TextBox)
+        Me.TabPage4.Controls.Add(Me.Dep12ComboBox)
+        Me.TabPage4.Controls.Add(Me.Dep11CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep11TextBox)
+        Me.TabPage4.Controls.Add(Me.Dep11ComboBox)
+        Me.TabPage4.Controls.Add(Me.Dep10CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep10TextBox)
+        Me.TabPage4.Controls.Add(Me.Dep10ComboBox)
+        Me.TabPage4.Controls.Add(Me.Dep9CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep9TextBox)
+        Me.TabPage4.Controls.Add(Me.Dep9ComboBox)
         Me.TabPage4.Controls.Add(Me.Dep8CheckBox)
         Me.TabPage4.Controls.Add(Me.Dep7CheckBox)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck6)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck5)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck4)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck3)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck2)
-        Me.TabPage4.Controls.Add(Me.DependencyCheck1)
+        Me.TabPage4.Controls.Add(Me.Dep6CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep5CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep4CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep3CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep2CheckBox)
+        Me.TabPage4.Controls.Add(Me.Dep1CheckBox)
         Me.TabPage4.Controls.Add(Me.CaptionLabel33)
         Me.TabPage4.Controls.Add(Me.Label36)
         Me.TabPage4.Controls.Add(Me.Label35)
@@ -1886,105 +1886,105 @@ Partial Class DiscountForm
         Me.ActionButton49.Text = Constants.lt()
         Me.ActionButton49.UseVisualStyleBackColor = True
         '
-        'DependencyCheck12
+        'Dep12CheckBox
         '
-        Me.DependencyCheck12.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck12.Location = New System.Drawing.Point(300, 342)
-        Me.DependencyCheck12.Name = Constants.lu()
-        Me.DependencyCheck12.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck12.TabIndex = 179
-        Me.DependencyCheck12.Text = Constants.lv()
-        Me.DependencyCheck12.UseVisualStyleBackColor = True
+        Me.Dep12CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep12CheckBox.Location = New System.Drawing.Point(300, 342)
+        Me.Dep12CheckBox.Name = Constants.lu()
+        Me.Dep12CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep12CheckBox.TabIndex = 179
+        Me.Dep12CheckBox.Text = Constants.lv()
+        Me.Dep12CheckBox.UseVisualStyleBackColor = True
         '
-        'InputBox12
+        'Dep12TextBox
         '
-        Me.InputBox12.Location = New System.Drawing.Point(17, 339)
-        Me.InputBox12.Name = Constants.lw()
-        Me.InputBox12.Size = New System.Drawing.Size(177, 22)
-        Me.InputBox12.TabIndex = 178
+        Me.Dep12TextBox.Location = New System.Drawing.Point(17, 339)
+        Me.Dep12TextBox.Name = Constants.lw()
+        Me.Dep12TextBox.Size = New System.Drawing.Size(177, 22)
+        Me.Dep12TextBox.TabIndex = 178
         '
-        'OptionCombo12
+        'Dep12ComboBox
         '
-        Me.OptionCombo12.FormattingEnabled = True
-        Me.OptionCombo12.Location = New System.Drawing.Point(200, 340)
-        Me.OptionCombo12.Name = Constants.lx()
-        Me.OptionCombo12.Size = New System.Drawing.Size(91, 22)
-        Me.OptionCombo12.TabIndex = 177
+        Me.Dep12ComboBox.FormattingEnabled = True
+        Me.Dep12ComboBox.Location = New System.Drawing.Point(200, 340)
+        Me.Dep12ComboBox.Name = Constants.lx()
+        Me.Dep12ComboBox.Size = New System.Drawing.Size(91, 22)
+        Me.Dep12ComboBox.TabIndex = 177
         '
-        'DependencyCheck11
+        'Dep11CheckBox
         '
-        Me.DependencyCheck11.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck11.Location = New System.Drawing.Point(300, 314)
-        Me.DependencyCheck11.Name = Constants.ly()
-        Me.DependencyCheck11.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck11.TabIndex = 176
-        Me.DependencyCheck11.Text = Constants.lv()
-        Me.DependencyCheck11.UseVisualStyleBackColor = True
+        Me.Dep11CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep11CheckBox.Location = New System.Drawing.Point(300, 314)
+        Me.Dep11CheckBox.Name = Constants.ly()
+        Me.Dep11CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep11CheckBox.TabIndex = 176
+        Me.Dep11CheckBox.Text = Constants.lv()
+        Me.Dep11CheckBox.UseVisualStyleBackColor = True
         '
-        'InputBox11
+        'Dep11TextBox
         '
-        Me.InputBox11.Location = New System.Drawing.Point(17, 311)
-        Me.InputBox11.Name = Constants.lz()
-        Me.InputBox11.Size = New System.Drawing.Size(177, 22)
-        Me.InputBox11.TabIndex = 175
+        Me.Dep11TextBox.Location = New System.Drawing.Point(17, 311)
+        Me.Dep11TextBox.Name = Constants.lz()
+        Me.Dep11TextBox.Size = New System.Drawing.Size(177, 22)
+        Me.Dep11TextBox.TabIndex = 175
         '
-        'OptionCombo11
+        'Dep11ComboBox
         '
-        Me.OptionCombo11.FormattingEnabled = True
-        Me.OptionCombo11.Location = New System.Drawing.Point(200, 312)
-        Me.OptionCombo11.Name = Constants.ma()
-        Me.OptionCombo11.Size = New System.Drawing.Size(91, 22)
-        Me.OptionCombo11.TabIndex = 174
+        Me.Dep11ComboBox.FormattingEnabled = True
+        Me.Dep11ComboBox.Location = New System.Drawing.Point(200, 312)
+        Me.Dep11ComboBox.Name = Constants.ma()
+        Me.Dep11ComboBox.Size = New System.Drawing.Size(91, 22)
+        Me.Dep11ComboBox.TabIndex = 174
         '
-        'DependencyCheck10
+        'Dep10CheckBox
         '
-        Me.DependencyCheck10.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck10.Location = New System.Drawing.Point(301, 286)
-        Me.DependencyCheck10.Name = Constants.mb()
-        Me.DependencyCheck10.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck10.TabIndex = 173
-        Me.DependencyCheck10.Text = Constants.lv()
-        Me.DependencyCheck10.UseVisualStyleBackColor = True
+        Me.Dep10CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep10CheckBox.Location = New System.Drawing.Point(301, 286)
+        Me.Dep10CheckBox.Name = Constants.mb()
+        Me.Dep10CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep10CheckBox.TabIndex = 173
+        Me.Dep10CheckBox.Text = Constants.lv()
+        Me.Dep10CheckBox.UseVisualStyleBackColor = True
         '
-        'InputBox10
+        'Dep10TextBox
         '
-        Me.InputBox10.Location = New System.Drawing.Point(18, 283)
-        Me.InputBox10.Name = Constants.mc()
-        Me.InputBox10.Size = New System.Drawing.Size(177, 22)
-        Me.InputBox10.TabIndex = 172
+        Me.Dep10TextBox.Location = New System.Drawing.Point(18, 283)
+        Me.Dep10TextBox.Name = Constants.mc()
+        Me.Dep10TextBox.Size = New System.Drawing.Size(177, 22)
+        Me.Dep10TextBox.TabIndex = 172
         '
-        'OptionCombo10
+        'Dep10ComboBox
         '
-        Me.OptionCombo10.FormattingEnabled = True
-        Me.OptionCombo10.Location = New System.Drawing.Point(201, 284)
-        Me.OptionCombo10.Name = Constants.md()
-        Me.OptionCombo10.Size = New System.Drawing.Size(91, 22)
-        Me.OptionCombo10.TabIndex = 171
+        Me.Dep10ComboBox.FormattingEnabled = True
+        Me.Dep10ComboBox.Location = New System.Drawing.Point(201, 284)
+        Me.Dep10ComboBox.Name = Constants.md()
+        Me.Dep10ComboBox.Size = New System.Drawing.Size(91, 22)
+        Me.Dep10ComboBox.TabIndex = 171
         '
-        'DependencyCheck9
+        'Dep9CheckBox
         '
-        Me.DependencyCheck9.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck9.Location = New System.Drawing.Point(301, 258)
-        Me.DependencyCheck9.Name = Constants.[me]()
-        Me.DependencyCheck9.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck9.TabIndex = 170
-        Me.DependencyCheck9.Text = Constants.lv()
-        Me.DependencyCheck9.UseVisualStyleBackColor = True
+        Me.Dep9CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep9CheckBox.Location = New System.Drawing.Point(301, 258)
+        Me.Dep9CheckBox.Name = Constants.[me]()
+        Me.Dep9CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep9CheckBox.TabIndex = 170
+        Me.Dep9CheckBox.Text = Constants.lv()
+        Me.Dep9CheckBox.UseVisualStyleBackColor = True
         '
-        'InputBox9
+        'Dep9TextBox
         '
-        Me.InputBox9.Location = New System.Drawing.Point(18, 255)
-        Me.InputBox9.Name = Constants.mf()
-        Me.InputBox9.Size = New System.Drawing.Size(177, 22)
-        Me.InputBox9.TabIndex = 169
+        Me.Dep9TextBox.Location = New System.Drawing.Point(18, 255)
+        Me.Dep9TextBox.Name = Constants.mf()
+        Me.Dep9TextBox.Size = New System.Drawing.Size(177, 22)
+        Me.Dep9TextBox.TabIndex = 169
         '
-        'OptionCombo9
+        'Dep9ComboBox
         '
-        Me.OptionCombo9.FormattingEnabled = True
-        Me.OptionCombo9.Location = New System.Drawing.Point(201, 256)
-        Me.OptionCombo9.Name = Constants.mg()
-        Me.OptionCombo9.Size = New System.Drawing.Size(91, 22)
-        Me.OptionCombo9.TabIndex = 168
+        Me.Dep9ComboBox.FormattingEnabled = True
+        Me.Dep9ComboBox.Location = New System.Drawing.Point(201, 256)
+        Me.Dep9ComboBox.Name = Constants.mg()
+        Me.Dep9ComboBox.Size = New System.Drawing.Size(91, 22)
+        Me.Dep9ComboBox.TabIndex = 168
         '
         'Dep8CheckBox
         '
@@ -2006,65 +2006,65 @@ Partial Class DiscountForm
         Me.Dep7CheckBox.Text = Constants.lv()
         Me.Dep7CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck6
+        'Dep6CheckBox
         '
-        Me.DependencyCheck6.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck6.Location = New System.Drawing.Point(301, 175)
-        Me.DependencyCheck6.Name = Constants.mj()
-        Me.DependencyCheck6.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck6.TabIndex = 165
-        Me.DependencyCheck6.Text = Constants.lv()
-        Me.DependencyCheck6.UseVisualStyleBackColor = True
+        Me.Dep6CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep6CheckBox.Location = New System.Drawing.Point(301, 175)
+        Me.Dep6CheckBox.Name = Constants.mj()
+        Me.Dep6CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep6CheckBox.TabIndex = 165
+        Me.Dep6CheckBox.Text = Constants.lv()
+        Me.Dep6CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck5
+        'Dep5CheckBox
         '
-        Me.DependencyCheck5.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck5.Location = New System.Drawing.Point(301, 148)
-        Me.DependencyCheck5.Name = Constants.mk()
-        Me.DependencyCheck5.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck5.TabIndex = 164
-        Me.DependencyCheck5.Text = Constants.lv()
-        Me.DependencyCheck5.UseVisualStyleBackColor = True
+        Me.Dep5CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep5CheckBox.Location = New System.Drawing.Point(301, 148)
+        Me.Dep5CheckBox.Name = Constants.mk()
+        Me.Dep5CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep5CheckBox.TabIndex = 164
+        Me.Dep5CheckBox.Text = Constants.lv()
+        Me.Dep5CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck4
+        'Dep4CheckBox
         '
-        Me.DependencyCheck4.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck4.Location = New System.Drawing.Point(301, 121)
-        Me.DependencyCheck4.Name = Constants.ml()
-        Me.DependencyCheck4.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck4.TabIndex = 163
-        Me.DependencyCheck4.Text = Constants.lv()
-        Me.DependencyCheck4.UseVisualStyleBackColor = True
+        Me.Dep4CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep4CheckBox.Location = New System.Drawing.Point(301, 121)
+        Me.Dep4CheckBox.Name = Constants.ml()
+        Me.Dep4CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep4CheckBox.TabIndex = 163
+        Me.Dep4CheckBox.Text = Constants.lv()
+        Me.Dep4CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck3
+        'Dep3CheckBox
         '
-        Me.DependencyCheck3.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck3.Location = New System.Drawing.Point(301, 94)
-        Me.DependencyCheck3.Name = Constants.mm()
-        Me.DependencyCheck3.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck3.TabIndex = 162
-        Me.DependencyCheck3.Text = Constants.lv()
-        Me.DependencyCheck3.UseVisualStyleBackColor = True
+        Me.Dep3CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep3CheckBox.Location = New System.Drawing.Point(301, 94)
+        Me.Dep3CheckBox.Name = Constants.mm()
+        Me.Dep3CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep3CheckBox.TabIndex = 162
+        Me.Dep3CheckBox.Text = Constants.lv()
+        Me.Dep3CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck2
+        'Dep2CheckBox
         '
-        Me.DependencyCheck2.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck2.Location = New System.Drawing.Point(301, 65)
-        Me.DependencyCheck2.Name = Constants.mn()
-        Me.DependencyCheck2.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck2.TabIndex = 161
-        Me.DependencyCheck2.Text = Constants.lv()
-        Me.DependencyCheck2.UseVisualStyleBackColor = True
+        Me.Dep2CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep2CheckBox.Location = New System.Drawing.Point(301, 65)
+        Me.Dep2CheckBox.Name = Constants.mn()
+        Me.Dep2CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep2CheckBox.TabIndex = 161
+        Me.Dep2CheckBox.Text = Constants.lv()
+        Me.Dep2CheckBox.UseVisualStyleBackColor = True
         '
-        'DependencyCheck1
+        'Dep1CheckBox
         '
-        Me.DependencyCheck1.ForeColor = System.Drawing.Color.Black
-        Me.DependencyCheck1.Location = New System.Drawing.Point(301, 40)
-        Me.DependencyCheck1.Name = Constants.mo()
-        Me.DependencyCheck1.Size = New System.Drawing.Size(88, 20)
-        Me.DependencyCheck1.TabIndex = 160
-        Me.DependencyCheck1.Text = Constants.lv()
-        Me.DependencyCheck1.UseVisualStyleBackColor = True
+        Me.Dep1CheckBox.ForeColor = System.Drawing.Color.Black
+        Me.Dep1CheckBox.Location = New System.Drawing.Point(301, 40)
+        Me.Dep1CheckBox.Name = Constants.mo()
+        Me.Dep1CheckBox.Size = New System.Drawing.Size(88, 20)
+        Me.Dep1CheckBox.TabIndex = 160
+        Me.Dep1CheckBox.Text = Constants.lv()
+        Me.Dep1CheckBox.UseVisualStyleBackColor = True
         '
         'CaptionLabel33
         '
@@ -2561,26 +2561,26 @@ Partial Class DiscountForm
     Friend WithEvents FisLimitTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents ActionButton49 As System.Windows.Forms.Button
-    Friend WithEvents DependencyCheck12 As System.Windows.Forms.CheckBox
-    Friend WithEvents InputBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents OptionCombo12 As System.Windows.Forms.ComboBox
-    Friend WithEvents DependencyCheck11 As System.Windows.Forms.CheckBox
-    Friend WithEvents InputBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents OptionCombo11 As System.Windows.Forms.ComboBox
-    Friend WithEvents DependencyCheck10 As System.Windows.Forms.CheckBox
-    Friend WithEvents InputBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents OptionCombo10 As System.Windows.Forms.ComboBox
-    Friend WithEvents DependencyCheck9 As System.Windows.Forms.CheckBox
-    Friend WithEvents InputBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents OptionCombo9 As System.Windows.Forms.ComboBox
+    Friend WithEvents Dep12CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dep12ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Dep11CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dep11ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Dep10CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dep10ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Dep9CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dep9ComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Dep8CheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents Dep7CheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck6 As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck5 As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck4 As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck3 As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck2 As System.Windows.Forms.CheckBox
-    Friend WithEvents DependencyCheck1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep6CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Dep1CheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents CaptionLabel33 As System.Windows.Forms.Label
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label35 As System.Windows.Forms.Label

@@ -206,28 +206,28 @@ Partial Public Class DiscountForm
             ' SelectedIndex is -1 when no tax option is selected, and that value is stored as is.
             PosMain.deps(0).kdvid = Dep1ComboBox.SelectedIndex
             PosMain.deps(0).isim = Dep1TextBox.Text
-            PosMain.deps(0).yemek = DependencyCheck1.Checked.ToString()
+            PosMain.deps(0).yemek = Dep1CheckBox.Checked.ToString()
             ' Every department gets the same fixed limit. The form offers no field for it.
             PosMain.deps(0).limit = 9999999
             PosMain.deps(1).kdvid = Dep2ComboBox.SelectedIndex
             PosMain.deps(1).isim = Dep2TextBox.Text
-            PosMain.deps(1).yemek = DependencyCheck2.Checked.ToString()
+            PosMain.deps(1).yemek = Dep2CheckBox.Checked.ToString()
             PosMain.deps(1).limit = 9999999
             PosMain.deps(2).kdvid = Dep3ComboBox.SelectedIndex
             PosMain.deps(2).isim = Dep3TextBox.Text
-            PosMain.deps(2).yemek = DependencyCheck3.Checked.ToString()
+            PosMain.deps(2).yemek = Dep3CheckBox.Checked.ToString()
             PosMain.deps(2).limit = 9999999
             PosMain.deps(3).kdvid = Dep4ComboBox.SelectedIndex
             PosMain.deps(3).isim = Dep4TextBox.Text
-            PosMain.deps(3).yemek = DependencyCheck4.Checked.ToString()
+            PosMain.deps(3).yemek = Dep4CheckBox.Checked.ToString()
             PosMain.deps(3).limit = 9999999
             PosMain.deps(4).kdvid = Dep5ComboBox.SelectedIndex
             PosMain.deps(4).isim = Dep5TextBox.Text
-            PosMain.deps(4).yemek = DependencyCheck5.Checked.ToString()
+            PosMain.deps(4).yemek = Dep5CheckBox.Checked.ToString()
             PosMain.deps(4).limit = 9999999
             PosMain.deps(5).kdvid = Dep6ComboBox.SelectedIndex
             PosMain.deps(5).isim = Dep6TextBox.Text
-            PosMain.deps(5).yemek = DependencyCheck6.Checked.ToString()
+            PosMain.deps(5).yemek = Dep6CheckBox.Checked.ToString()
             PosMain.deps(5).limit = 9999999
             PosMain.deps(6).kdvid = Dep7ComboBox.SelectedIndex
             PosMain.deps(6).isim = Dep7TextBox.Text
@@ -237,24 +237,24 @@ Partial Public Class DiscountForm
             PosMain.deps(7).isim = Dep8TextBox.Text
             PosMain.deps(7).yemek = Dep8CheckBox.Checked.ToString()
             PosMain.deps(7).limit = 9999999
-            PosMain.deps(8).kdvid = OptionCombo9.SelectedIndex
-            PosMain.deps(8).isim = InputBox9.Text
-            PosMain.deps(8).yemek = DependencyCheck9.Checked.ToString()
+            PosMain.deps(8).kdvid = Dep9ComboBox.SelectedIndex
+            PosMain.deps(8).isim = Dep9TextBox.Text
+            PosMain.deps(8).yemek = Dep9CheckBox.Checked.ToString()
             PosMain.deps(8).limit = 9999999
             ' Departments 10 to 12 have their own Try, so a failure there still lets departments 1
             ' to 9 be saved and sent.
             Try
-                PosMain.deps(9).kdvid = OptionCombo10.SelectedIndex
-                PosMain.deps(9).isim = InputBox10.Text
-                PosMain.deps(9).yemek = DependencyCheck10.Checked.ToString()
+                PosMain.deps(9).kdvid = Dep10ComboBox.SelectedIndex
+                PosMain.deps(9).isim = Dep10TextBox.Text
+                PosMain.deps(9).yemek = Dep10CheckBox.Checked.ToString()
                 PosMain.deps(9).limit = 9999999
-                PosMain.deps(10).kdvid = OptionCombo11.SelectedIndex
-                PosMain.deps(10).isim = InputBox11.Text
-                PosMain.deps(10).yemek = DependencyCheck11.Checked.ToString()
+                PosMain.deps(10).kdvid = Dep11ComboBox.SelectedIndex
+                PosMain.deps(10).isim = Dep11TextBox.Text
+                PosMain.deps(10).yemek = Dep11CheckBox.Checked.ToString()
                 PosMain.deps(10).limit = 9999999
-                PosMain.deps(11).kdvid = OptionCombo12.SelectedIndex
-                PosMain.deps(11).isim = InputBox12.Text
-                PosMain.deps(11).yemek = DependencyCheck12.Checked.ToString()
+                PosMain.deps(11).kdvid = Dep12ComboBox.SelectedIndex
+                PosMain.deps(11).isim = Dep12TextBox.Text
+                PosMain.deps(11).yemek = Dep12CheckBox.Checked.ToString()
                 PosMain.deps(11).limit = 9999999
             Catch k As Exception
             End Try
