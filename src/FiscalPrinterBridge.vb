@@ -14,20 +14,20 @@ Imports System.Windows.Forms
 Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     ''' <summary>
-    ''' There is one printer session per bridge instance. Connect and disconnect go through the
-    ''' FormatLine overloads.
+    ''' There is one printer session per bridge instance. Connect and Disconnect open and
+    ''' close it.
     ''' </summary>
     Dim HuginOKC As CompactPrinter = New CompactPrinter
     Private client As Socket
     ''' <summary>
-    ''' The basket is created on the first item in basket mode and cleared by FormatSlip.
+    ''' The basket is created on the first item in basket mode and cleared by PrintBasket.
     ''' </summary>
     Dim sepet As ReceiptData
     Dim serverInfo As New DeviceInfo
     Dim yazarkasaport As IO.Ports.SerialPort
     Dim ipep As IPEndPoint
 
-    Public Overrides Function FormatHeader(res As String, user As String) As String
+    Public Overrides Function PrintRemark(res As String, user As String) As String
 
         ' This centres text on a 24-column line. Text longer than 24 characters gets no padding.
         ' Math.Round rounds half to even, so 10 characters give 7 spaces, 11 give round(6.5) = 6,
@@ -37,7 +37,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatPayment() As String
+    Public Overrides Function PrintClosingRemark() As String
 
         Dim total = (Constants.wv)
         Dim payStartPoint As Integer = Math.Round((24 - Mid(total, 1, 24).Length) / 2)
@@ -47,7 +47,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatLine(okcbaglanti_tip As String, yazarkasaport As String, TerminalNo As String, ipAdress As String, port As String) As String
+    Public Overrides Function Connect(okcbaglanti_tip As String, yazarkasaport As String, TerminalNo As String, basketSale As String, managerPassword As String) As String
         If okcbaglanti_tip = Constants.ww Then
             Me.yazarkasaport = New IO.Ports.SerialPort(yazarkasaport, 115200)
             ' Failures while setting the port properties are ignored so that Open is still
@@ -102,8 +102,8 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
             ' caller.
             ipep = New IPEndPoint(IPAddress.Parse(yazarkasaport), 4444)
 
-            ' An existing socket is reused. A new one is built only after the single-argument
-            ' FormatLine has set client to Nothing.
+            ' An existing socket is reused. A new one is built only after Disconnect has
+            ' set client to Nothing.
             If client Is Nothing Then
 
                 client = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
@@ -112,9 +112,9 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                 Try
                     client.Connect(ipep)
                 Catch exception As Exception
-                    ' A failed connect disposes the socket through the single-argument FormatLine
+                    ' A failed connect disposes the socket through Disconnect
                     ' so the next attempt starts fresh.
-                    FormatLine(TerminalNo)
+                    Disconnect(TerminalNo)
                     Return Constants.wy
                 End Try
 
@@ -141,7 +141,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                 End If
 
             Catch exception As Exception
-                FormatLine(TerminalNo)
+                Disconnect(TerminalNo)
                 Return exception.Message
             End Try
         End If
@@ -152,7 +152,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
     ''' This disconnects based on PosMain.okcbaglanti_tip, not on which field is set. Closing a
     ''' serial port that was never opened raises an error, and its message is returned.
     ''' </summary>
-    Public Overrides Function FormatLine(terminal As String) As String
+    Public Overrides Function Disconnect(terminal As String) As String
 
         Try
             If PosMain.okcbaglanti_tip = Constants.ww Then
@@ -176,7 +176,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatHeader() As String
+    Public Overrides Function ReadPaidAmount() As String
 
         Dim startp As String = HuginOKC.GetSalesInfo
 
@@ -189,7 +189,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatTotal() As String
+    Public Overrides Function ReadSalesTotal() As String
 
         Dim startp As String = Constants.sa
         startp = HuginOKC.GetSalesInfo
@@ -202,15 +202,15 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         End If
     End Function
 
-    Public Overrides Function FormatLine(starp As String, endp As String, enabledFlag As String) As String
+    Public Overrides Function PrintEJPeriodic(starp As String, endp As String, enabledFlag As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintEJPeriodic(CInt(starp), CInt(endp), CInt(starp), CInt(endp), 1))
 
     End Function
 
-    Public Overrides Function FormatLine(paswd As String, cashier As String) As String
+    Public Overrides Function SignInCashier(cashierCode As String, password As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.SignInCashier(CInt(paswd), cashier))
+        Return ReadLastLogMessage(HuginOKC.SignInCashier(CInt(cashierCode), password))
 
     End Function
 
@@ -220,41 +220,40 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatFooter() As String
+    Public Overrides Function PrintDocumentHeader() As String
 
         Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader)
 
     End Function
 
-    Public Overrides Function FormatHeader(total As String, cashier As String, taxNumber As String, cusname As String, isreturn As String) As String
+    Public Overrides Function PrintDocumentHeaderType1(total As String, cashier As String, taxNumber As String, documentDate As String, isreturn As String) As String
 
-        ' The cusname argument carries the date, which must match Constants.pf exactly under the
+        ' The documentDate argument must match Constants.pf exactly under the
         ' invariant culture. Otherwise ParseExact throws.
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((1), total, cashier, DateTime.ParseExact(cusname, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((1), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
-    Public Overrides Function FormatTotal(total As String, cashier As String, taxNumber As String, cusname As String, isreturn As String) As String
+    Public Overrides Function PrintDocumentHeaderType2(total As String, cashier As String, taxNumber As String, documentDate As String, isreturn As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((2), total, cashier, DateTime.ParseExact(cusname, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
-
-    End Function
-
-    Public Overrides Function FormatItem(total As String, cashier As String, taxNumber As String, cusname As String, isreturn As String) As String
-
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((3), total, cashier, DateTime.ParseExact(cusname, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((2), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
-    Public Overrides Function FormatHeader(paymentType As String, cashier As String, isreturn As String) As String
+    Public Overrides Function PrintDocumentHeaderType3(total As String, cashier As String, taxNumber As String, documentDate As String, isreturn As String) As String
 
-        ' The cashier value goes in the first argument, isreturn is read as the Decimal amount,
-        ' and the document type is 6.
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((cashier), CDec(isreturn), 6))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((3), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
-    Public Overrides Function FormatAmount() As String
+    Public Overrides Function PrintDocumentHeaderType6(paymentType As String, cashier As String, amount As String) As String
+
+        ' The cashier value goes in the first argument, and the document type is 6.
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((cashier), CDec(amount), 6))
+
+    End Function
+
+    Public Overrides Function PrintFoodDocumentHeader() As String
 
         ' Document type 4 prints only after the food document header succeeds. On failure, the raw
         ' status code is returned, not the log text.
@@ -269,13 +268,13 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatLine(uid As String, cashier As String, isreturn As String, amount As String, docNum As String, fee As String) As String
+    Public Overrides Function PrintCollectionDocumentHeader(uid As String, cashier As String, documentDate As String, amount As String, docNum As String, fee As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintCollectionDocumentHeader(cashier, DateTime.ParseExact(isreturn, Constants.pf, DateTimeFormatInfo.InvariantInfo), CDec(amount), uid, docNum, CDec(fee)))
+        Return ReadLastLogMessage(HuginOKC.PrintCollectionDocumentHeader(cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo), CDec(amount), uid, docNum, CDec(fee)))
 
     End Function
 
-    Public Overrides Function FormatTax() As String
+    Public Overrides Function PrintSubtotal() As String
 
         Dim startp As String = HuginOKC.PrintSubtotal(True)
 
@@ -295,22 +294,22 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatVoid() As String
+    Public Overrides Function VoidReceipt() As String
 
         Return ReadLastLogMessage(HuginOKC.VoidReceipt)
 
     End Function
 
-    Public Overrides Function FormatReturn() As String
+    Public Overrides Function CloseReceipt() As String
 
         Return ReadLastLogMessage(HuginOKC.CloseReceipt(True))
 
     End Function
 
-    Public Overrides Function FormatLine(productName As String, barkodu As String, quantity As String, ByVal deptId As String, price As String, adj As String, label As String, adjustmentType As String, type As String) As String
+    Public Overrides Function SellItem(productName As String, barkodu As String, quantity As String, ByVal deptId As String, price As String, adj As String, label As String, adjustmentType As String, type As String) As String
 
         ' In basket mode, items only collect in sepet and nothing reaches the printer until
-        ' FormatSlip sends them in one JSON call. Otherwise each item prints at once.
+        ' PrintBasket sends them in one JSON call. Otherwise each item prints at once.
         If PosMain.sepetsatis Then
 
             If sepet Is Nothing Then
@@ -343,7 +342,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatSlip() As String
+    Public Overrides Function PrintBasket() As String
 
         Dim json As String = JsonConvert.SerializeObject(sepet)
         If sepet Is Nothing Then
@@ -364,13 +363,13 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatItem(value As String, label As String) As String
+    Public Overrides Function PercentDiscount(value As String, label As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintAdjustment(3, 0, CInt(value)))
 
     End Function
 
-    Public Overrides Function FormatPayment(value As String, label As String) As String
+    Public Overrides Function AmountDiscount(value As String, label As String) As String
 
         ' FormatNumber rounds the amount to 2 decimals in the current culture before CDec reads it
         ' back.
@@ -379,7 +378,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
     End Function
 
     'PrintAdjustment (2-totaladj, 3-subtot)
-    Public Overrides Function FormatFooter(value As String) As String
+    Public Overrides Function SubtotalAmountDiscount(value As String) As String
 
         ' The subtotal is requested before the adjustment, and 0 converts to False here.
         HuginOKC.PrintSubtotal(0)
@@ -387,14 +386,14 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatCustomer(value As String) As String
+    Public Overrides Function SubtotalPercentDiscount(value As String) As String
 
         HuginOKC.PrintSubtotal(0)
         Return ReadLastLogMessage(HuginOKC.PrintAdjustment(3, 0, CInt(value)))
 
     End Function
 
-    Public Overrides Function FormatCash() As String
+    Public Overrides Function PrintXReport() As String
 
         Dim startp As String = HuginOKC.PrintXReport(3)
 
@@ -408,7 +407,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatCard() As String
+    Public Overrides Function PrintZReport() As String
 
         Dim startp As String = HuginOKC.PrintZReport
 
@@ -421,58 +420,58 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatAmount(reportname As String) As String
+    Public Overrides Function PrintEndDayReport(reportname As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintEndDayReport)
 
     End Function
 
-    Public Overrides Function FormatTotal(start As String, endp As String, reportname As String) As String
+    Public Overrides Function PrintEJPeriodicByDate(start As String, endp As String, reportname As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintEJPeriodic(CDate(start), CDate(endp), 1))
 
     End Function
 
-    Public Overrides Function FormatPayment(start As String, endp As String, reportname As String, isreturn As String, cashier As String) As String
+    Public Overrides Function PrintEJPeriodic(start As String, endp As String, reportname As String, isreturn As String, cashier As String) As String
 
         ' The argument order differs from the parameter names: start, reportname, endp, isreturn.
         Return ReadLastLogMessage(HuginOKC.PrintEJPeriodic(CInt(start), CInt(reportname), CInt(endp), CInt(isreturn), 1))
 
     End Function
 
-    Public Overrides Function FormatItem(firstZNum As String, endDate As String, reportname As String) As String
+    Public Overrides Function PrintEJPeriodicByZ(firstZNum As String, endDate As String, reportname As String) As String
 
         ' endDate fills the first and third arguments, and firstZNum fills the second and fourth.
         Return ReadLastLogMessage(HuginOKC.PrintEJPeriodic(CInt(endDate), CInt(firstZNum), CInt(endDate), CInt(firstZNum), 1))
 
     End Function
 
-    Public Overrides Function FormatFooter(startp As String, endp As String) As String
+    Public Overrides Function PrintPeriodicDateReport(startp As String, endp As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintPeriodicDateReport(CDate(startp), CDate(endp), 1, True))
 
     End Function
 
-    Public Overrides Function FormatCustomer(firstZNum As String, endDate As String) As String
+    Public Overrides Function PrintPeriodicZZReport(firstZNum As String, endDate As String) As String
 
         Return ReadLastLogMessage(HuginOKC.PrintPeriodicZZReport(CInt(firstZNum), CInt(endDate), 1, True))
 
     End Function
 
-    Public Overrides Function FormatDate() As String
+    Public Overrides Function PrintEJDetail() As String
 
         Return ReadLastLogMessage(HuginOKC.PrintEJDetail(3))
 
     End Function
 
-    Public Overrides Function FormatLine(type As String, cusId As String, convRate As String, currency As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
+    Public Overrides Function Pay(type As String, cusId As String, convRate As String, amount As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
 
         Dim retval As String = Constants.sa
-        ' A currency value of Constants.cm means the remaining subtotal is paid: the total (field 2
+        ' An amount of Constants.cm means the remaining subtotal is paid: the total (field 2
         ' of PrintSubtotal) less what is paid already (field 3).
-        If currency = Constants.cm Then
+        If amount = Constants.cm Then
             Dim subtotal() As String = HuginOKC.PrintSubtotal(True).Split(New String() {Constants.qh}, StringSplitOptions.None)
-            currency = CDec(subtotal(2)) - CDec(subtotal(3))
+            amount = CDec(subtotal(2)) - CDec(subtotal(3))
         End If
         ' An empty conversion rate becomes 0. CInt later rounds it to a whole number, half to
         ' even.
@@ -483,12 +482,12 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         ' Type 1 must get EFT authorisation first. The payment is only recorded when the
         ' authorisation status is 0.
         If type <> 1 Then
-            retval = HuginOKC.PrintPayment(CInt(type), CInt(convRate), CDec(currency))
+            retval = HuginOKC.PrintPayment(CInt(type), CInt(convRate), CDec(amount))
         Else
-            retval = HuginOKC.GetEFTAuthorisation(CDec(currency), CInt(cusId), Constants.sa)
+            retval = HuginOKC.GetEFTAuthorisation(CDec(amount), CInt(cusId), Constants.sa)
 
             If CDbl(retval.Split(New String() {Constants.qh}, StringSplitOptions.None)(0)) = 0 Then
-                retval = HuginOKC.PrintPayment(1, CInt(convRate), CDec(currency))
+                retval = HuginOKC.PrintPayment(1, CInt(convRate), CDec(amount))
             End If
 
         End If
@@ -500,11 +499,11 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
             If (CDbl(retval.Split(New String() {Constants.qh}, StringSplitOptions.None)(3)) >= CDbl(retval.Split(New String() {Constants.qh}, StringSplitOptions.None)(2))) Then
                 ' The optional customer, VA and ticket lines print as centred remarks before the
                 ' footer and the close, so they appear on the closed receipt.
-                If cuName <> Constants.sa Then FormatHeader(cuName, CStr(0))
-                If vaInfo <> Constants.sa Then FormatHeader(vaInfo, CStr(0))
-                If ticketInfo <> Constants.sa Then FormatHeader(ticketInfo, CStr(0))
-                FormatPayment()
-                Return FormatReturn()
+                If cuName <> Constants.sa Then PrintRemark(cuName, CStr(0))
+                If vaInfo <> Constants.sa Then PrintRemark(vaInfo, CStr(0))
+                If ticketInfo <> Constants.sa Then PrintRemark(ticketInfo, CStr(0))
+                PrintClosingRemark()
+                Return CloseReceipt()
 
             Else
                 Return ReadLastLogMessage(retval)
@@ -518,7 +517,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatReport() As String
+    Public Overrides Function ReadCreditNames() As String
 
         Dim y As String = Constants.sa
 
@@ -539,7 +538,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatGiftCard() As String
+    Public Overrides Function ReadCreditNamesFrom5() As String
 
         Dim y As String = Constants.cm
         ' Slots 5 to 7 are renumbered 0 to 2 in the output, which starts with Constants.cm.
@@ -558,7 +557,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Return y
     End Function
 
-    Public Overrides Function FormatVat() As String
+    Public Overrides Function ReadVatRates() As String
 
         ' Only indexes 0 to 7 are filled and joined. A rate is used only when field 0 is
         ' Constants.cm and field 1 is Constants.co. Any other slot becomes "0".
@@ -579,7 +578,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Return vat(0) + Constants.qh + vat(1) + Constants.qh + vat(2) + Constants.qh + vat(3) + Constants.qh + vat(4) + Constants.qh + vat(5) + Constants.qh + vat(6) + Constants.qh + vat(7)
     End Function
 
-    Public Overrides Function FormatReceiptNumber() As String
+    Public Overrides Function ReadDepartments() As String
 
         Dim vat(7) As String
 
@@ -609,7 +608,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                 deps(i1).limit = depresult.Split(New String() {Constants.qh}, StringSplitOptions.None)(4)
                 deps(i1).yemek = depresult.Split(New String() {Constants.qh}, StringSplitOptions.None)(5)
                 ' The food flag is sent as 1 or 0 instead of True or False, because SetDepartment
-                ' in FormatCancel reads it back that way.
+                ' in SetDepartments reads it back that way.
                 deptr &= (deps(i1).kdvid) & Constants.qh & (deps(i1).kdvorani) & Constants.qh & deps(i1).isim & Constants.qh & (deps(i1).limit) & Constants.qh & Replace(Replace(CStr(deps(i1).yemek), CStr(True), CStr(1)), CStr(False), CStr(0)) & Constants.qz
             Else
                 Return ReadLastLogMessage(depresult)
@@ -619,7 +618,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Return deptr
     End Function
 
-    Public Overrides Function FormatTrailer() As String
+    Public Overrides Function ReadCurrencies() As String
         ' PosMain.kurs is replaced on each call. If a later currency fails, only the entries read
         ' before it are filled.
         PosMain.kurs = New PosMain.CurrencyInfo(7) {}
@@ -659,12 +658,12 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         End Try
     End Function
 
-    Public Overrides Function FormatCancel(conffunc As String) As String
+    Public Overrides Function SetDepartments(departmentList As String) As String
 
         ' Entries are separated by '~' and fields by '|', in this order: VAT index, unused slot,
         ' name, limit, food flag. The loop stops two entries short of the end, so 10 pieces set 8
         ' departments.
-        Dim parameters() As String = conffunc.Split("~"c)
+        Dim parameters() As String = departmentList.Split("~"c)
         Dim i As Integer = 0
         Dim ret As String = Constants.sa
         Dim ubound = parameters.Length - 3
@@ -775,13 +774,13 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatTotal(type As String, amount As String) As String
+    Public Overrides Function PrintParkDocument(type As String, parkDate As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintParkDocument(type, Date.ParseExact(amount, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintParkDocument(type, Date.ParseExact(parkDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
-    Public Overrides Function FormatCustomer() As String
+    Public Overrides Function PrintReturnDocument() As String
 
         Return ReadLastLogMessage(PrintReturnHeader(Constants.cw, Constants.sa, CStr(1), CStr(Now.Date)))
     End Function
@@ -793,34 +792,34 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatTotal(amount As String) As String
+    Public Overrides Function CashIn(amount As String) As String
 
         Return ReadLastLogMessage(HuginOKC.CashIn(CDec(amount)))
     End Function
 
-    Public Overrides Function FormatItem(amount As String) As String
+    Public Overrides Function CashOut(amount As String) As String
 
         Return ReadLastLogMessage(HuginOKC.CashOut(CDec(amount)))
 
     End Function
 
-    Public Overrides Function FormatFooter(currency As String, uid As String, cashier As String, vaInfo As String, ticketInfo As String) As String
+    Public Overrides Function PayChoosingType(amount As String, uid As String, cashier As String, vaInfo As String, ticketInfo As String) As String
 
         ' The arguments shift position in the payment call. uid lands in the decimalAmount slot
         ' and cashier in the cuName slot. uid equal to Constants.bo selects type Constants.cm, and
         ' anything else selects Constants.en.
         If uid = Constants.bo Then
-            Return FormatLine(Constants.cm, CStr(0), CStr(0), currency, uid, cashier, vaInfo, ticketInfo)
+            Return Pay(Constants.cm, CStr(0), CStr(0), amount, uid, cashier, vaInfo, ticketInfo)
         Else
-            Return FormatLine(Constants.en, CStr(0), CStr(0), currency, uid, cashier, vaInfo, ticketInfo)
+            Return Pay(Constants.en, CStr(0), CStr(0), amount, uid, cashier, vaInfo, ticketInfo)
 
         End If
 
     End Function
 
-    Public Overrides Function FormatHeader(currency As String, cusId As String, convRate As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
+    Public Overrides Function Pay(amount As String, cusId As String, convRate As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
 
-        Return FormatLine(Constants.co, cusId, convRate, currency, decimalAmount, cuName, vaInfo, ticketInfo)
+        Return Pay(Constants.co, cusId, convRate, amount, decimalAmount, cuName, vaInfo, ticketInfo)
 
     End Function
 
@@ -830,9 +829,9 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatHeader(currency As String, convRate As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
+    Public Overrides Function Pay(amount As String, convRate As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
 
-        Return FormatLine(Constants.em, CStr(0), convRate, currency, decimalAmount, cuName, vaInfo, ticketInfo)
+        Return Pay(Constants.em, CStr(0), convRate, amount, decimalAmount, cuName, vaInfo, ticketInfo)
 
     End Function
 
@@ -878,18 +877,18 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatCard(currency As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
+    Public Overrides Function Pay(amount As String, decimalAmount As String, cuName As String, vaInfo As String, ticketInfo As String) As String
 
-        Return FormatLine(Constants.em, CStr(1), CStr(0), currency, decimalAmount, cuName, vaInfo, ticketInfo)
+        Return Pay(Constants.em, CStr(1), CStr(0), amount, decimalAmount, cuName, vaInfo, ticketInfo)
 
     End Function
 
-    Public Overrides Function FormatTax(pType As String) As String
+    Public Overrides Function VoidPayment(pType As String) As String
 
         Return ReadLastLogMessage(HuginOKC.VoidPayment(CInt(pType)))
     End Function
 
-    Public Overrides Function FormatSeparator() As String
+    Public Overrides Function ReadProgramOption() As String
 
         Dim usb As String = HuginOKC.GetProgramOptions(2)
         If usb.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
@@ -900,7 +899,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatVoid(yesNo As String) As String
+    Public Overrides Function SaveProgramOption(yesNo As String) As String
 
         ' Val turns yesNo into a number first, so an empty or non-numeric value stores "0".
         Dim usb As String = HuginOKC.SaveProgramOptions(2, CStr(Val(yesNo)))
@@ -912,7 +911,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     End Function
 
-    Public Overrides Function FormatBarcode() As String
+    Public Overrides Function ReadLogo() As String
         ' Logos 1 to 5 fill slots 1 to 5. Slot 0 stays Nothing and joins as empty, so the result
         ' starts with Constants.qh.
         Dim logo(5) As String
@@ -930,51 +929,51 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Return logo(0) + Constants.qh + logo(1) + Constants.qh + logo(2) + Constants.qh + logo(3) + Constants.qh + logo(4) + Constants.qh + logo(5)
     End Function
 
-    Public Overrides Function FormatPayment(currency As String, convRate As String, rateLimit As String) As String
+    Public Overrides Function SetCurrencyRates(rate1 As String, rate2 As String, rate3 As String) As String
 
         Dim result As String = Constants.sa
 
         ' The currency settings are saved in the order 1, 2, 3, stopping at the first reply whose
         ' status is not 0. Earlier settings stay saved.
-        result = HuginOKC.SetCurrencyInfo(1, Constants.xi, CDec(Replace(currency, Constants.pv, Constants.pa)))
+        result = HuginOKC.SetCurrencyInfo(1, Constants.xi, CDec(Replace(rate1, Constants.pv, Constants.pa)))
         If result.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) <> 0 Then
             Return ReadLastLogMessage(result)
         End If
-        result = HuginOKC.SetCurrencyInfo(2, Constants.xj, CDec(Replace(convRate, Constants.pv, Constants.pa)))
+        result = HuginOKC.SetCurrencyInfo(2, Constants.xj, CDec(Replace(rate2, Constants.pv, Constants.pa)))
         If result.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) <> 0 Then
             Return ReadLastLogMessage(result)
         End If
-        result = HuginOKC.SetCurrencyInfo(3, Constants.xk, CDec(Replace(rateLimit, Constants.pv, Constants.pa)))
+        result = HuginOKC.SetCurrencyInfo(3, Constants.xk, CDec(Replace(rate3, Constants.pv, Constants.pa)))
         Return ReadLastLogMessage(result)
     End Function
 
-    Public Overrides Function FormatLine(paymentList As String, depList As String, discountList As String, discountsLists2 As String, discountsLists3 As String, g1 As String, g2 As String, g3 As String, g4 As String, g5 As String) As String
+    Public Overrides Function SetLogo(line1 As String, line2 As String, line3 As String, line4 As String, line5 As String, g1 As String, g2 As String, g3 As String, g4 As String, g5 As String) As String
 
         Dim result As String = Constants.sa
 
         ' Only the status field is kept, so ReadLastLogMessage receives just the code. Logos are
         ' set 1 to 5 and stop at the first failure.
-        result = HuginOKC.SetLogo(1, paymentList).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
+        result = HuginOKC.SetLogo(1, line1).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
         If result <> Constants.cm Then
             Return ReadLastLogMessage(result)
         End If
 
-        result = HuginOKC.SetLogo(2, depList).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
+        result = HuginOKC.SetLogo(2, line2).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
         If result <> Constants.cm Then
             Return ReadLastLogMessage(result)
         End If
 
-        result = HuginOKC.SetLogo(3, discountList).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
+        result = HuginOKC.SetLogo(3, line3).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
         If result <> Constants.cm Then
             Return ReadLastLogMessage(result)
         End If
 
-        result = HuginOKC.SetLogo(4, discountsLists2).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
+        result = HuginOKC.SetLogo(4, line4).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
         If result <> Constants.cm Then
             Return ReadLastLogMessage(result)
         End If
 
-        result = HuginOKC.SetLogo(5, discountsLists3).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
+        result = HuginOKC.SetLogo(5, line5).Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
         If result <> Constants.cm Then
             Return ReadLastLogMessage(result)
         End If
@@ -987,14 +986,14 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Return Constants.cm
     End Function
 
-    Public Overrides Function FormatCancel() As String
+    Public Overrides Function CloseReceiptIfPaid() As String
 
         Dim startP As String = HuginOKC.PrintSubtotal(True)
 
         ' The receipt closes only when the paid amount (field 3) reaches the total (field 2).
         If CDbl(startP.Split(New String() {Constants.qh}, StringSplitOptions.None)(3)) >= CDbl(startP.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)) Then
-            FormatPayment()
-            Return FormatReturn()
+            PrintClosingRemark()
+            Return CloseReceipt()
 
         Else
             Return CStr(CDbl(Constants.xl & CStr(CDbl(startP.Split(New String() {Constants.qh}, StringSplitOptions.None)(3)))) >= CDbl(startP.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)))
