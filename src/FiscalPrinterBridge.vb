@@ -365,7 +365,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     Public Overrides Function PercentDiscount(value As String, label As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(3, 0, CInt(value)))
+        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(AdjustmentKind.PERCENT_DISCOUNT, 0, CInt(value)))
 
     End Function
 
@@ -373,7 +373,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
         ' FormatNumber rounds the amount to 2 decimals in the current culture before CDec reads it
         ' back.
-        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(2, CDec(FormatNumber(value, 2)), 0))
+        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(AdjustmentKind.DISCOUNT, CDec(FormatNumber(value, 2)), 0))
 
     End Function
 
@@ -382,14 +382,14 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
         ' The subtotal is requested before the adjustment, and 0 converts to False here.
         HuginOKC.PrintSubtotal(0)
-        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(2, CDec(FormatNumber(value, 2)), 0))
+        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(AdjustmentKind.DISCOUNT, CDec(FormatNumber(value, 2)), 0))
 
     End Function
 
     Public Overrides Function SubtotalPercentDiscount(value As String) As String
 
         HuginOKC.PrintSubtotal(0)
-        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(3, 0, CInt(value)))
+        Return ReadLastLogMessage(HuginOKC.PrintAdjustment(AdjustmentKind.PERCENT_DISCOUNT, 0, CInt(value)))
 
     End Function
 
@@ -481,13 +481,13 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
         ' Type 1 must get EFT authorisation first. The payment is only recorded when the
         ' authorisation status is 0.
-        If type <> 1 Then
+        If type <> PaymentMethod.CREDIT Then
             retval = HuginOKC.PrintPayment(CInt(type), CInt(convRate), CDec(amount))
         Else
             retval = HuginOKC.GetEFTAuthorisation(CDec(amount), CInt(cusId), Constants.sa)
 
             If CDbl(retval.Split(New String() {Constants.qh}, StringSplitOptions.None)(0)) = 0 Then
-                retval = HuginOKC.PrintPayment(1, CInt(convRate), CDec(amount))
+                retval = HuginOKC.PrintPayment(PaymentMethod.CREDIT, CInt(convRate), CDec(amount))
             End If
 
         End If
