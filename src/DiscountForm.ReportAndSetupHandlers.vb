@@ -271,7 +271,7 @@ Partial Public Class DiscountForm
             Catch t As Exception
             End Try
 
-            Dim txmlkay As String = PosMain.ProcessCommand(a.Constants.sd() & dephatasifirlama & a.Constants.pa() & PosMain.yoneticisifre & a.Constants.pb())
+            PosMain.ProcessCommand(a.Constants.sd() & dephatasifirlama & a.Constants.pa() & PosMain.yoneticisifre & a.Constants.pb())
         Catch ex As Exception
             ' When this message shows, any department values assigned before the failure remain in
             ' PosMain.deps.

@@ -39,7 +39,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     Public Overrides Function PrintClosingRemark() As String
 
-        Dim total = (Constants.wv)
+        Dim total = Constants.wv
         Dim payStartPoint As Integer = Math.Round((24 - Mid(total, 1, 24).Length) / 2)
         HuginOKC.PrintRemarkLine(Split(Space(payStartPoint) + total, Constants.pa))
 
@@ -86,7 +86,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                     HuginOKC.LogDirectory = Application.StartupPath + Constants.tw
                     Return Constants.cm
                 Else
-                    Return connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0).ToString
+                    Return connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
                 End If
 
             Catch exception As Exception
@@ -137,7 +137,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                     HuginOKC.LogDirectory = Application.StartupPath + Constants.tw
                     Return Constants.cm
                 Else
-                    Return connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0).ToString
+                    Return connRes.Split(New String() {Constants.qh}, StringSplitOptions.None)(0)
                 End If
 
             Catch exception As Exception
@@ -191,8 +191,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     Public Overrides Function ReadSalesTotal() As String
 
-        Dim startp As String = Constants.sa
-        startp = HuginOKC.GetSalesInfo
+        Dim startp As String = HuginOKC.GetSalesInfo
 
         If startp.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
             Return startp.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
@@ -230,26 +229,26 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
         ' The documentDate argument must match Constants.pf exactly under the
         ' invariant culture. Otherwise ParseExact throws.
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((1), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader(1, total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
     Public Overrides Function PrintDocumentHeaderType2(total As String, cashier As String, taxNumber As String, documentDate As String, isreturn As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((2), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader(2, total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
     Public Overrides Function PrintDocumentHeaderType3(total As String, cashier As String, taxNumber As String, documentDate As String, isreturn As String) As String
 
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((3), total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader(3, total, cashier, DateTime.ParseExact(documentDate, Constants.pf, DateTimeFormatInfo.InvariantInfo)))
 
     End Function
 
     Public Overrides Function PrintDocumentHeaderType6(paymentType As String, cashier As String, amount As String) As String
 
         ' The cashier value goes in the first argument, and the document type is 6.
-        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader((cashier), CDec(amount), 6))
+        Return ReadLastLogMessage(HuginOKC.PrintDocumentHeader(cashier, CDec(amount), 6))
 
     End Function
 
@@ -622,7 +621,6 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         ' PosMain.kurs is replaced on each call. If a later currency fails, only the entries read
         ' before it are filled.
         PosMain.kurs = New PosMain.CurrencyInfo(7) {}
-        Dim res As String
         Dim starp As String = Constants.sa
         Dim retval As String = Constants.sa
 
@@ -637,8 +635,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
                 PosMain.kurs(i).sembol = Replace(starp.Split(New String() {Constants.qh}, StringSplitOptions.None)(2), Constants.xb, Constants.sa)
                 PosMain.kurs(i).numberOfCentDigit = CStr(4)
             Else
-                res = ReadLastLogMessage(starp)
-                Return res
+                Return ReadLastLogMessage(starp)
             End If
 
         Next
@@ -702,7 +699,6 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
         Dim result As String = Constants.sa
 
         Try
-            Dim errorCode As Integer = 0
             result = CStr(printerResponse.Split(New String() {Constants.qh}, StringSplitOptions.None)(0))
 
             ' Codes Constants.hg and Constants.en count as success only after ClearError has reset
@@ -716,7 +712,7 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
                 ' For any other status, the reply itself is not shown. The text comes from field 4
                 ' of the printer's last log entry.
-                Return HuginOKC.GetLastLog().Split(New String() {Constants.qh}, StringSplitOptions.None)(4).ToString
+                Return HuginOKC.GetLastLog().Split(New String() {Constants.qh}, StringSplitOptions.None)(4)
             End If
 
         Catch ex As NullReferenceException
@@ -890,11 +886,11 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
     Public Overrides Function ReadProgramOption() As String
 
-        Dim usb As String = HuginOKC.GetProgramOptions(2)
-        If usb.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
-            Return usb.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
+        Dim options As String = HuginOKC.GetProgramOptions(2)
+        If options.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
+            Return options.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
         Else
-            Return ReadLastLogMessage(usb)
+            Return ReadLastLogMessage(options)
         End If
 
     End Function
@@ -902,11 +898,11 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
     Public Overrides Function SaveProgramOption(yesNo As String) As String
 
         ' Val turns yesNo into a number first, so an empty or non-numeric value stores "0".
-        Dim usb As String = HuginOKC.SaveProgramOptions(2, CStr(Val(yesNo)))
-        If usb.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
-            Return usb.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
+        Dim options As String = HuginOKC.SaveProgramOptions(2, CStr(Val(yesNo)))
+        If options.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
+            Return options.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
         Else
-            Return ReadLastLogMessage(usb)
+            Return ReadLastLogMessage(options)
         End If
 
     End Function
@@ -918,11 +914,11 @@ Public Class FiscalPrinterBridge : Inherits ReceiptFormatter
 
         For i As Integer = 1 To 5
 
-            Dim fetchvat As String = HuginOKC.GetLogo(i)
-            If fetchvat.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
-                logo(i) = fetchvat.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
+            Dim logoReply As String = HuginOKC.GetLogo(i)
+            If logoReply.Split(New String() {Constants.qh}, StringSplitOptions.None)(0) = Constants.cm Then
+                logo(i) = logoReply.Split(New String() {Constants.qh}, StringSplitOptions.None)(2)
             Else
-                Return ReadLastLogMessage(fetchvat)
+                Return ReadLastLogMessage(logoReply)
             End If
         Next
 

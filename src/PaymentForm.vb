@@ -131,7 +131,7 @@ Public Class PaymentForm
     Public Sub LoadCurrencyList(ByVal response As String, con As ComboBox)
         cevap = PosMain.ProcessCommand(response)
         Dim liste As New Dictionary(Of String, String)
-        Dim tp123 As Object
+        Dim satir As Object
         liste.Clear()
         liste.Add(949, Constants.qw())
         ' Items.Clear throws while DataSource is set, so the binding is removed first.
@@ -146,15 +146,15 @@ Public Class PaymentForm
             ReDim PosMain.kurs(CInt(CallByName(CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None), Constants.ra(), CallType.Get) - 1))
             ' Any error, such as a record with fewer than five fields or a repeated code
             ' (including 949), ends the loop silently. Entries added before it stay.
-            For tuc As Object = 1 To CallByName(CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None), Constants.ra(), CallType.Get) - 1
-                tp123 = CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None)(tuc)
+            For i As Object = 1 To CallByName(CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None), Constants.ra(), CallType.Get) - 1
+                satir = CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None)(i)
                 ' Fields 0, 2, 3 and 4 of each record are used; field 1 is ignored.
-                PosMain.kurs(tuc).kod = CallByName(tp123, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(0)
-                PosMain.kurs(tuc).sembol = CallByName(tp123, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(2)
-                PosMain.kurs(tuc).kur = CallByName(tp123, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(3)
-                PosMain.kurs(tuc).numberOfCentDigit = CallByName(tp123, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(4)
-                liste.Add(PosMain.kurs(tuc).kod, PosMain.kurs(tuc).sembol)
-            Next tuc
+                PosMain.kurs(i).kod = CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(0)
+                PosMain.kurs(i).sembol = CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(2)
+                PosMain.kurs(i).kur = CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(3)
+                PosMain.kurs(i).numberOfCentDigit = CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(4)
+                liste.Add(PosMain.kurs(i).kod, PosMain.kurs(i).sembol)
+            Next i
         Catch ex As Exception
         End Try
 
@@ -208,14 +208,14 @@ Public Class PaymentForm
     ''' </summary>
     Public Sub LoadBankList(ByVal response As String, con As ComboBox, con2 As ComboBox)
         Dim liste As New Dictionary(Of String, String)
-        Dim retunvale
+        Dim satir
         cevap = PosMain.ProcessCommand(response)
         Try
             ' A repeated bank key or a record without two fields ends parsing; the list keeps what
             ' was read so far.
             For i As Object = 1 To CallByName(CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None), Constants.ra(), CallType.Get) - 1
-                retunvale = CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None)(i)
-                liste.Add(CallByName(retunvale, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(0), CallByName(retunvale, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(1))
+                satir = CallByName(cevap, Constants.qg(), CallType.Get, New String() {Constants.qz()}, StringSplitOptions.None)(i)
+                liste.Add(CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(0), CallByName(satir, Constants.qg(), CallType.Get, New String() {Constants.qh()}, StringSplitOptions.None)(1))
             Next
         Catch ex As Exception
         End Try

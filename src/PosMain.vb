@@ -7,7 +7,7 @@ Public Module PosMain
     Public Device As ReceiptFormatter = New FiscalPrinterBridge
 
 
-    Public calismamodu As Boolean = CBool(False)
+    Public calismamodu As Boolean = False
 
     Public sepetsatis As String = Constants.sc()
     Public inposuygualamano As Integer = 1
@@ -262,7 +262,6 @@ Public Module PosMain
             '' Perform the conversion from one encoding to the other.
             Dim convertedBytes As Byte() = System.Text.Encoding.Convert(sourceEncoding, targetEncoding, sourceBytes)
 
-            Dim converted As String = targetEncoding.GetString(convertedBytes)
 
             Return convertedBytes
 
@@ -338,7 +337,7 @@ Public Module PosMain
 
 
     Public Function ProcessCommand(ByVal command As String) As String
-OSCILL:
+RetryCommand:
         Try
 
             LogMessage(command)
@@ -474,7 +473,7 @@ OSCILL:
                 Case Constants.wj()
                     result = Device.SetDepartments(parameters(0))
                 Case Constants.wk()
-                    result = Device.SignInCashier(parameters(0), parameters(1)).ToString()
+                    result = Device.SignInCashier(parameters(0), parameters(1))
                 Case Constants.wl()
                     result = Device.FormatItem()
                 Case Else
@@ -490,12 +489,12 @@ OSCILL:
         Catch ex As NullReferenceException
             Device.Disconnect(okcbaglanti_serino)
             Device.Connect(okcbaglanti_tip, okcbaglanti_adres, okcbaglanti_serino, sepetsatis, yoneticisifre)
-            GoTo OSCILL
+            GoTo RetryCommand
         Catch ex2 As Exception
             If ex2.Message = Constants.wq() Or ex2.Message = Constants.wr() Then
                 Device.Disconnect(okcbaglanti_serino)
                 Device.Connect(okcbaglanti_tip, okcbaglanti_adres, okcbaglanti_serino, sepetsatis, yoneticisifre)
-                GoTo OSCILL
+                GoTo RetryCommand
             Else
 
                 LogMessage(Constants.wp() & ex2.Message)
