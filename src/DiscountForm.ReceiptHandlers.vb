@@ -134,7 +134,7 @@ Partial Public Class DiscountForm
         PosMain.indirim.tutar = 0
     End Sub
 
-    Private Sub LoadOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+    Private Sub ConnectRegister(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
         PosMain.LogMessageToFile(Constants.OrderDetailsStartMessage())
         ' The password is stored on PosMain before sending, so other code reading yoneticisifre
         ' sees this value even if the command fails.
@@ -185,7 +185,7 @@ Partial Public Class DiscountForm
         PosMain.indirim.tutar = 0
     End Sub
 
-    Private Sub SubmitPairRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub SignInCashier(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cevap = PosMain.ProcessCommand(Constants.PairRecordCommand() & CmbKasiyerKod.Text & Constants.Separator() & TxtKasiyerSifre.Text & Constants.Terminator())
         PosMain.LogMessageToFile(cevap)
     End Sub

@@ -189,7 +189,7 @@ Partial Public Class DiscountForm
         PosMain.sepetsatis = CheckBox1.Checked
     End Sub
 
-    Private Sub OnSubmitRequestClick(sender As Object, e As EventArgs) Handles Button38.Click
+    Private Sub OnSaveHeaderClick(sender As Object, e As EventArgs) Handles Button38.Click
         ' The log records the entered limit rather than the reply, because cevap is overwritten by
         ' the header command right after.
         cevap = PosMain.ProcessCommand(a.Constants.rx() & FisLimitTextBox.Text & a.Constants.pb())
@@ -200,7 +200,7 @@ Partial Public Class DiscountForm
         PosMain.LogMessageToFile(cevap)
     End Sub
 
-    Private Sub OnSaveSettingsClick(sender As Object, e As EventArgs) Handles DepkaydetButton.Click
+    Private Sub OnSaveDepartmentsClick(sender As Object, e As EventArgs) Handles DepkaydetButton.Click
         Try
 
             ' SelectedIndex is -1 when no tax option is selected, and that value is stored as is.
